@@ -1,0 +1,53 @@
+Imports System.Net.Mail
+Imports System.Net.Mime
+Public Class frmToolsSendSingleEmail
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+    Private Sub btnSendEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendEmail.Click
+        ' Nothing is read or sent when the email settings check fails.
+        If CheckEmailSettings() = False Then Exit Sub 'emailsettings(host, username, password, savepassword, sendingusername)not filled out
+        '-------------------Prepare the message------------------------------
+        Dim strFromAddress As String
+        Dim strPassword As String
+        Dim strSMTPHost As String
+        Try
+            ' The sender address is also used as the SMTP user name for the credentials.
+            strFromAddress = GetStringSetting("SettingsMain", "EmailAddress")
+            strPassword = GetStringSetting("SettingsMain", "EmailPassword")
+            strSMTPHost = GetStringSetting("SettingsMain", "SMTPHost")
+
+            Dim myMessage As New System.Net.Mail.MailMessage
+            Dim mySMTP As New SmtpClient(strSMTPHost)
+            Dim myNetworkCreds = New System.Net.NetworkCredential(strFromAddress, strPassword)
+
+            mySMTP.UseDefaultCredentials = False
+            mySMTP.Credentials = myNetworkCreds
+
+            ' MailAddress throws on an empty or malformed address, and the empty Catch below means
+            ' the user sees no message.
+            myMessage.To.Add(New System.Net.Mail.MailAddress(txtEmailAddress.Text))
+            myMessage.From = New System.Net.Mail.MailAddress(strFromAddress)
+
+            Dim info As FileVersionInfo = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location)
+
+            myMessage.Subject = txtSubject.Text
+            myMessage.Body = txtMessage.Text
+            info = Nothing
+            ' The string "False" converts to the Boolean False, so the body is sent as plain text.
+            myMessage.IsBodyHtml = "False"
+
+            mySMTP.Host = strSMTPHost
+            mySMTP.Send(myMessage)
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub frmToolsSendSingleEmail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ReadData()
+    End Sub
+    Private Sub ReadData()
+        ' The recipient is taken from the customer form once, at load, and the box is read-only
+        ' here.
+        txtEmailAddress.Text = frmCustomersMod.txtEmail.Text
+    End Sub
+End Class

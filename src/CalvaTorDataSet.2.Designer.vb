@@ -6,7 +6,7 @@ Partial Public Class CalvaTorDataSet
         Implements Global.System.Collections.IEnumerable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function AddEstimatesInvoicesMainRhRow( _
+        Public Overloads Function AddEstimatesInvoicesMainRhRow( _
                     ByVal OrderID As Decimal,  _
                     ByVal OrderType As String,  _
                     ByVal OrderNumber As Decimal,  _

@@ -240,10 +240,11 @@ Public Class frmToolsSplash
 
         'Check if the Settings2 record exists, if not, create the vehicle makes and models
         strQuery = "select ID from Settings2" & strPublicAppInitials
-        ' This table is named Settings2Rh. When it is empty only the vehicle makes and models are
-        ' created here.
+        ' This table is named Settings2Rh. When it is empty the vehicle makes and models are
+        ' created here, and its record is written so that a later start does not make them again.
         If GetRecordCount(strQuery) < 1 Then
             CreateVehicleMakesAndModels()
+            CreateSettings2Record()
         End If
 
         strQuery = "select ID from Settings" & strPublicAppInitials

@@ -1053,6 +1053,13 @@ Module modUtils
     End Function
 
     ''' <summary>
+    ''' Creates the log file that WriteLogFileEntry appends to, if it is missing.
+    ''' </summary>
+    Public Sub CreateLogFile()
+        If Not File.Exists("CalvaTorLog.log") Then File.Create("CalvaTorLog.log").Close()
+    End Sub
+
+    ''' <summary>
     ''' The log name has no folder, so it is written in the current working directory.
     ''' </summary>
     Public Sub WriteLogFileEntry(ByVal DataToWrite As String)

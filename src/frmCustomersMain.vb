@@ -1,0 +1,3 @@
+Public Class frmCustomersMain
+    Inherits System.Windows.Forms.Form
+End Class

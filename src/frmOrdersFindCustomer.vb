@@ -1,0 +1,3 @@
+Public Class frmOrdersFindCustomer
+    Inherits System.Windows.Forms.Form
+End Class

@@ -39,7 +39,6 @@ Public Class frmRptWorkOrder
 
     Private Sub frmRptWorkOrder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Me.rptRepairOrderAllTableAdapter.Fill(Me.CalvaTorDataSet.rptRepairOrderAll)
         'Set form level variables
         Me.CancelButton = Me.btnClose
         ' These flags start False on every load, and only the CreateBlankImage routines set them.
@@ -62,7 +61,8 @@ Public Class frmRptWorkOrder
         'Populate table with data
         UpdateRptRepairOrderAll()
         PauseTime(1)
-        ' Re-renders the report after the rows for this order have been inserted.
+        ' Loads this order's rows into the report's DataSet, then re-renders the report.
+        Me.rptRepairOrderAllTableAdapter.Fill(Me.CalvaTorDataSet.rptRepairOrderAll)
         Me.ReportViewer1.RefreshReport()
 
 
@@ -141,12 +141,12 @@ Public Class frmRptWorkOrder
         Dim strFooter As String = ""
         Dim strSymptoms As String = ""
 
-        'Get Footer from Sa
-        Dim boo As Boolean = IsDBNull(GetStringSetting("SettingsSa", "RepairOrderFooter"))
+        'Get Footer from the Settings table of these initials, where frmSettingsFooters saves it
+        Dim boo As Boolean = IsDBNull(GetStringSetting("Settings" & strPublicAppInitials, "RepairOrderFooter"))
         If boo = True Then
             strFooter = ""
         Else
-            strFooter = GetStringSetting("SettingsSa", "RepairOrderFooter")
+            strFooter = GetStringSetting("Settings" & strPublicAppInitials, "RepairOrderFooter")
         End If
 
         'Get order info from db
@@ -290,8 +290,7 @@ Public Class frmRptWorkOrder
 
             Dim intPartsSearch As Integer = 0
 
-            ' Every OrdersItems row for the order is read here, whatever its ItemType.
-            strSQL = "select * from OrdersItems" & strPublicAppInitials & " where OrderID=" & intOrderID
+            strSQL = "select * from OrdersItems" & strPublicAppInitials & " where ItemType='Parts' and OrderID=" & intOrderID
             Dim cn9 As New SqlCeConnection(strPublicConnectionString)
             cn9.Open()
             Dim cmd9 As New SqlCeCommand(strSQL, cn9)

@@ -16,9 +16,9 @@ Public Class frmToolsPictureAddEdit
             ' and no starting picture.
             If strPublicPictureAddEditCalledFrom = "frmCustomersAddEditVehicle" Then
                 Me.Text = "Vehicle Picture"
-                strImageName = frmCustomersMod.strImageName
+                strImageName = frmCustomersAddEditVehicle.strImageName
                 If strImageName <> "" Then
-                    PictureBox1.Image = Image.FromFile(strImageName)
+                    PictureBox1.Image = Image.FromFile(My.Settings.PictureFolder & "\" & strImageName)
                 End If
             End If
         Catch ex As Exception

@@ -14,7 +14,7 @@ Public Class frmToolsSendSingleEmail
         Try
             ' The sender address is also used as the SMTP user name for the credentials.
             strFromAddress = GetStringSetting("SettingsMain", "EmailAddress")
-            strPassword = "" & GetStringSetting("SettingsMain", "EmailPassword")
+            strPassword = GetStringSetting("SettingsMain", "EmailPassword")
             strSMTPHost = GetStringSetting("SettingsMain", "SMTPHost")
 
             Dim myMessage As New System.Net.Mail.MailMessage

@@ -696,7 +696,7 @@ Module modUtils
         strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
         CheckEmailSettings = True
         Dim strEmailAddress As String = GetStringSetting("SettingsMain", "EmailAddress")
-        Dim strSMTPHost As String = "" & GetStringSetting("SettingsMain", "SMTPHOST")
+        Dim strSMTPHost As String = GetStringSetting("SettingsMain", "SMTPHOST")
 
         If strEmailAddress = "" Then 'if no company email address is entered!
             CheckEmailSettings = False

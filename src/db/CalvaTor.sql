@@ -1,11 +1,12 @@
 -- Schema of CalvaTor.sdf: the tables and columns the program reads and writes.
 -- Settings rows are made by the splash on first start; rptRepairOrderAll is made by the work order printout.
+-- Text settings that the code reads into Strings before any is saved (Settings2Rh, SMTPHost, EmailPassword) start empty.
 CREATE TABLE SettingsMain (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   BusinessName nvarchar(100), Street nvarchar(100), City nvarchar(50), State nvarchar(50), PostalCode nvarchar(20),
   Phone nvarchar(50), Fax nvarchar(50), EmailAddress nvarchar(100), Website nvarchar(100),
   Tax1Rate float, Tax2Rate float, SecondTaxApplyOnFirstTax bit, TwoLevelsTaxation bit, RoundingDecimalPlaces int,
-  Tax1Name nvarchar(15), Tax2Name nvarchar(15), SMTPHost nvarchar(100), EmailPassword nvarchar(100), AdminLoggedIn bit
+  Tax1Name nvarchar(15), Tax2Name nvarchar(15), SMTPHost nvarchar(100) DEFAULT '', EmailPassword nvarchar(100) DEFAULT '', AdminLoggedIn bit
 );
 CREATE TABLE SettingsRh (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,

@@ -83,7 +83,7 @@ Public Class frmSettingsFooters
             Try
                 cn = New SqlServerCE.SqlCeConnection(strPublicConnectionString)
                 cn.Open()
-                strSQL = "Update SettingsMain SET RepairOrderFooter=@Footer"
+                strSQL = "Update Settings" & strPublicAppInitials & " SET RepairOrderFooter=@Footer"
 
                 cmd = New SqlServerCE.SqlCeCommand(strSQL, cn)
                 cmd.Parameters.AddWithValue("@Footer", Me.txtFooter.Text)
@@ -210,13 +210,13 @@ Public Class frmSettingsFooters
                 ' Errors are logged only; the dialog still opens with whatever text the box held.
                 Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
-        ElseIf frmSettingsMain.strFooterType = "repair Order" Then
-            'Reading Default From SettingsAi
+        ElseIf frmSettingsMain.strFooterType = "repair order" Then
+            'Reading Default From SettingsRh ("Settings" & strPublicAppInitials), where WriteData saves it
             Try
                 Dim cn4 As New SqlServerCE.SqlCeConnection
                 Dim cmd4 As SqlServerCE.SqlCeCommand
                 Dim dr4 As SqlServerCE.SqlCeDataReader
-                strSQL = "SELECT RepairOrderFooter from SettingsAi"
+                strSQL = "SELECT RepairOrderFooter from Settings" & strPublicAppInitials
 
                 cn4 = New SqlServerCE.SqlCeConnection(strPublicConnectionString)
                 cn4.Open()

@@ -47,7 +47,10 @@ Namespace Global.System.Data.SqlServerCe
             If Not File.Exists(DataSource) Then
                 Throw New FileNotFoundException("The database file cannot be found. Check the path to the database. [ Data Source = " & DataSource & " ]", DataSource)
             End If
-            Inner = New SqliteConnection("Data Source=" & DataSource & ";Version=3;FailIfMissing=True")
+            ' Journal Mode=WAL: as in SQL Server Compact, a write on one connection must not fail
+            ' while a reader on another is still open (the printed work order inserts its rows
+            ' while it reads the order's items); SQLite allows that only in WAL mode.
+            Inner = New SqliteConnection("Data Source=" & DataSource & ";Version=3;FailIfMissing=True;Journal Mode=WAL")
             Inner.Open()
         End Sub
 

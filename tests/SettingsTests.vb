@@ -1,0 +1,135 @@
+Imports System.Data.SqlServerCe
+Imports System.Data
+Imports System.IO
+
+''' <summary>The settings issue's jobs: the shop's settings, and the work order footer.</summary>
+Public Class SettingsTests
+
+    <Fact>
+    Public Sub SettingsAreSavedLoadedBackAndNamedOnTheSplash()
+        StartProgram()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "rh-pictures-" & Guid.NewGuid().ToString("N"))
+        WhenShown(Of frmSettingsMain)(Sub(f)
+                                          f.txtBusinessName.Text = "Bayside Restorations"
+                                          f.txtStreet.Text = "12 Harbour Rd"
+                                          f.txtCity.Text = "Bayside"
+                                          f.txtEmailAddress.Text = "shop@bayside.example"
+                                          f.txtSMTPHost.Text = "localhost"
+                                          f.txtEmailPassword.Text = "secret"
+                                          f.txtPictureFolder.Text = folder
+                                          f.btnSaveAndClose.PerformClick()
+                                      End Sub)
+        Run(Sub() My.MyProject.Forms.frmMain.btnSettings.PerformClick())
+        Dim shown As String() = Nothing
+        WhenShown(Of frmSettingsMain)(Sub(f)
+                                          shown = {f.txtBusinessName.Text, f.txtStreet.Text, f.txtCity.Text, f.txtEmailAddress.Text, f.txtSMTPHost.Text, f.txtEmailPassword.Text, f.txtPictureFolder.Text}
+                                          f.btnClose.PerformClick()
+                                      End Sub)
+        Run(Sub() My.MyProject.Forms.frmMain.btnSettings.PerformClick())
+        Assert.Equal(New String() {"Bayside Restorations", "12 Harbour Rd", "Bayside", "shop@bayside.example", "localhost", "secret", folder}, shown)
+        ' The picture folder is on disk already, since the program ends without saving My.Settings.
+        My.MySettings.Default.Reload()
+        Assert.Equal(folder, My.MySettings.Default.PictureFolder)
+        ' E-mail and pictures now find what they need, and a restart's splash names the business.
+        Dim checks As Object() = Nothing
+        Dim licensed As String = ""
+        Run(Sub()
+                checks = {CheckEmailSettings(), PicturesFolderExists()}
+                My.MyProject.Forms.frmToolsSplash.Dispose()
+                My.MyProject.Forms.frmToolsSplash.Show()
+                licensed = My.MyProject.Forms.frmToolsSplash.lblLicensedTo.Text
+            End Sub)
+        Assert.Equal(New Object() {True, True}, checks)
+        Assert.Equal("This software is Licensed to: Bayside Restorations", licensed)
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub FooterDialogShowsTheDefaultSavesShowsItAgainAndRefusesEmpty()
+        StartProgram()
+        Dim first, reopened As String
+        Dim openAfterRefusal As Boolean
+        WhenShown(Of frmSettingsMain)(
+            Sub(f)
+                WhenShown(Of frmSettingsFooters)(Sub(g)
+                                                     first = g.txtFooter.Text
+                                                     g.txtFooter.Text = "Thank you for your business"
+                                                     g.btnSaveAndClose.PerformClick()
+                                                 End Sub)
+                f.btnFooter.PerformClick()
+                WhenShown(Of frmSettingsFooters)(Sub(g)
+                                                     reopened = g.txtFooter.Text
+                                                     g.txtFooter.Text = "   "
+                                                     g.btnSaveAndClose.PerformClick()
+                                                     openAfterRefusal = g.Visible
+                                                     g.btnClose.PerformClick()
+                                                 End Sub)
+                f.btnFooter.PerformClick()
+                f.btnClose.PerformClick()
+            End Sub)
+        Run(Sub() My.MyProject.Forms.frmMain.btnSettings.PerformClick())
+        Assert.Equal("Repair Order Footer", first)
+        Assert.Equal("Thank you for your business", reopened)
+        Assert.True(openAfterRefusal)
+        Assert.Equal(New String() {"Invalid Footer."}, Messages.ToArray())
+        Assert.Equal(New Object() {"Thank you for your business"}, Query("select RepairOrderFooter from SettingsRh").ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub PrintedWorkOrderCarriesTheSavedFooterAndTheShop()
+        StartProgram()
+        WhenShown(Of frmSettingsMain)(
+            Sub(f)
+                WhenShown(Of frmSettingsFooters)(Sub(g)
+                                                     g.txtFooter.Text = "Thank you for your business"
+                                                     g.btnSaveAndClose.PerformClick()
+                                                 End Sub)
+                f.btnFooter.PerformClick()
+                f.txtBusinessName.Text = "Bayside Restorations"
+                f.txtStreet.Text = "12 Harbour Rd"
+                f.btnSaveAndClose.PerformClick()
+            End Sub)
+        Run(Sub() My.MyProject.Forms.frmMain.btnSettings.PerformClick())
+        Execute("insert into OrdersMainRh (OrderType, OrderNumber, CustomerID, CustomerName) values ('Work Order', 301, 0, 'Pat Lee')")
+        Execute("insert into OrdersItemsRh (OrderID, ItemType, ItemCode, ItemName, Loc1PartQty, SinglePrice, TotalPrice) values (" & Query("select ID from OrdersMainRh")(0) & ", 'Parts', 'HC1', 'Hubcap', 2, 10, 20)")
+        Dim rows As Object()() = Nothing
+        WhenShown(Of frmOrdersMain)(
+            Sub(f)
+                f.DataGridView1.CurrentCell = f.DataGridView1.Item(1, 0)
+                f.GetType().GetMethod("DataGridView1_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DataGridView1, New DataGridViewCellEventArgs(1, 0)})
+                WhenShown(Of frmRptWorkOrder)(Sub(r)
+                                                  rows = r.CalvaTorDataSet.rptRepairOrderAll.Rows.Cast(Of DataRow)().Select(Function(x) New Object() {x("ItemName"), x("Footer"), x("BusinessName"), x("BusinessStreet")}).ToArray()
+                                                  r.btnClose.PerformClick()
+                                              End Sub)
+                f.btnPrint.PerformClick()
+                f.btnClose.PerformClick()
+            End Sub)
+        Run(Sub() My.MyProject.Forms.frmMain.btnInvoices.PerformClick())
+        Assert.Equal(New Object()() {New Object() {"Hubcap", "Thank you for your business", "Bayside Restorations", "12 Harbour Rd"}}, rows)
+    End Sub
+
+    <Fact>
+    Public Sub CloseKeepsTheSavedSettingsAndFooter()
+        StartProgram()
+        WhenShown(Of frmSettingsMain)(
+            Sub(f)
+                WhenShown(Of frmSettingsFooters)(Sub(g)
+                                                     g.txtFooter.Text = "Not saved"
+                                                     g.btnClose.PerformClick()
+                                                 End Sub)
+                f.btnFooter.PerformClick()
+                f.txtBusinessName.Text = "Not saved"
+                f.btnClose.PerformClick()
+            End Sub)
+        Run(Sub() My.MyProject.Forms.frmMain.btnSettings.PerformClick())
+        Assert.Equal(New Object() {""}, Query("select BusinessName from SettingsMain").ToArray())
+        Assert.Equal(New Object() {"Repair Order Footer"}, Query("select RepairOrderFooter from SettingsRh").ToArray())
+    End Sub
+
+    Private Shared Sub Execute(ByVal sql As String)
+        Using cn As New SqlCeConnection(strPublicConnectionString)
+            cn.Open()
+            Call New SqlCeCommand(sql, cn).ExecuteNonQuery()
+        End Using
+    End Sub
+End Class

@@ -9,39 +9,46 @@ Public Class SettingsTests
     Public Sub SettingsAreSavedLoadedBackAndNamedOnTheSplash()
         StartProgram()
         Dim folder As String = Path.Combine(Path.GetTempPath(), "rh-pictures-" & Guid.NewGuid().ToString("N"))
-        WhenShown(Of frmSettingsMain)(Sub(f)
-                                          f.txtBusinessName.Text = "Bayside Restorations"
-                                          f.txtStreet.Text = "12 Harbour Rd"
-                                          f.txtCity.Text = "Bayside"
-                                          f.txtEmailAddress.Text = "shop@bayside.example"
-                                          f.txtSMTPHost.Text = "localhost"
-                                          f.txtEmailPassword.Text = "secret"
-                                          f.txtPictureFolder.Text = folder
-                                          f.btnSaveAndClose.PerformClick()
-                                      End Sub)
-        Run(Sub() My.MyProject.Forms.frmMain.btnSettings.PerformClick())
-        Dim shown As String() = Nothing
-        WhenShown(Of frmSettingsMain)(Sub(f)
-                                          shown = {f.txtBusinessName.Text, f.txtStreet.Text, f.txtCity.Text, f.txtEmailAddress.Text, f.txtSMTPHost.Text, f.txtEmailPassword.Text, f.txtPictureFolder.Text}
-                                          f.btnClose.PerformClick()
-                                      End Sub)
-        Run(Sub() My.MyProject.Forms.frmMain.btnSettings.PerformClick())
-        Assert.Equal(New String() {"Bayside Restorations", "12 Harbour Rd", "Bayside", "shop@bayside.example", "localhost", "secret", folder}, shown)
-        ' The picture folder is on disk already, since the program ends without saving My.Settings.
-        My.MySettings.Default.Reload()
-        Assert.Equal(folder, My.MySettings.Default.PictureFolder)
-        ' E-mail and pictures now find what they need, and a restart's splash names the business.
-        Dim checks As Object() = Nothing
-        Dim licensed As String = ""
-        Run(Sub()
-                checks = {CheckEmailSettings(), PicturesFolderExists()}
-                My.MyProject.Forms.frmToolsSplash.Dispose()
-                My.MyProject.Forms.frmToolsSplash.Show()
-                licensed = My.MyProject.Forms.frmToolsSplash.lblLicensedTo.Text
-            End Sub)
-        Assert.Equal(New Object() {True, True}, checks)
-        Assert.Equal("This software is Licensed to: Bayside Restorations", licensed)
-        Assert.Empty(Messages)
+        ' My.Settings lives on in the user's settings file, so the earlier folder is put back at the end.
+        Dim earlierFolder As String = My.MySettings.Default.PictureFolder
+        Try
+            WhenShown(Of frmSettingsMain)(Sub(f)
+                                              f.txtBusinessName.Text = "Bayside Restorations"
+                                              f.txtStreet.Text = "12 Harbour Rd"
+                                              f.txtCity.Text = "Bayside"
+                                              f.txtEmailAddress.Text = "shop@bayside.example"
+                                              f.txtSMTPHost.Text = "localhost"
+                                              f.txtEmailPassword.Text = "secret"
+                                              f.txtPictureFolder.Text = folder
+                                              f.btnSaveAndClose.PerformClick()
+                                          End Sub)
+            Run(Sub() My.MyProject.Forms.frmMain.btnSettings.PerformClick())
+            Dim shown As String() = Nothing
+            WhenShown(Of frmSettingsMain)(Sub(f)
+                                              shown = {f.txtBusinessName.Text, f.txtStreet.Text, f.txtCity.Text, f.txtEmailAddress.Text, f.txtSMTPHost.Text, f.txtEmailPassword.Text, f.txtPictureFolder.Text}
+                                              f.btnClose.PerformClick()
+                                          End Sub)
+            Run(Sub() My.MyProject.Forms.frmMain.btnSettings.PerformClick())
+            Assert.Equal(New String() {"Bayside Restorations", "12 Harbour Rd", "Bayside", "shop@bayside.example", "localhost", "secret", folder}, shown)
+            ' The picture folder is on disk already, since the program ends without saving My.Settings.
+            My.MySettings.Default.Reload()
+            Assert.Equal(folder, My.MySettings.Default.PictureFolder)
+            ' E-mail and pictures now find what they need, and a restart's splash names the business.
+            Dim checks As Object() = Nothing
+            Dim licensed As String = ""
+            Run(Sub()
+                    checks = {CheckEmailSettings(), PicturesFolderExists()}
+                    My.MyProject.Forms.frmToolsSplash.Dispose()
+                    My.MyProject.Forms.frmToolsSplash.Show()
+                    licensed = My.MyProject.Forms.frmToolsSplash.lblLicensedTo.Text
+                End Sub)
+            Assert.Equal(New Object() {True, True}, checks)
+            Assert.Equal("This software is Licensed to: Bayside Restorations", licensed)
+            Assert.Empty(Messages)
+        Finally
+            My.MySettings.Default.PictureFolder = earlierFolder
+            My.MySettings.Default.Save()
+        End Try
     End Sub
 
     <Fact>

@@ -228,8 +228,10 @@ Public Class frmOrdersMain
                 LogError(Me.Name.ToString + ": " + strPublicProcedureName + ": " + ex.Message + " ")
             End Try
 
-            ' The grid reloads whether the delete succeeded or was logged as an error.
+            ' The grid reloads whether the delete succeeded or was logged as an error, and the
+            ' deleted row is no longer the selection that Edit and Print use.
             FillDataGrid()
+            intCurrentRowDBID = Nothing
         End If
 
     End Sub

@@ -26,7 +26,7 @@ Public Class frmOrdersNotes
         Try
             cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
-            strSQL = "Update OrdersMain SET Notes=@Notes where ID=" & frmMain.intOrderID
+            strSQL = "Update OrdersMain" & strPublicAppInitials & " SET Notes=@Notes where ID=" & frmMain.intOrderID
             cmd = New SqlCeCommand(strSQL, cn)
             cmd.Parameters.AddWithValue("@Notes", txtNotes.Text)
             cmd.ExecuteNonQuery()
@@ -44,7 +44,7 @@ Public Class frmOrdersNotes
             Dim cmd As SqlCeCommand
             Dim cn As New SqlCeConnection
 
-            strSQL = "select Notes from OrdersMain where ID =" & frmMain.intOrderID
+            strSQL = "select Notes from OrdersMain" & strPublicAppInitials & " where ID =" & frmMain.intOrderID
             cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             cmd = New SqlCeCommand(strSQL, cn)

@@ -87,8 +87,9 @@ Public Class frmOrdersVehiclesQuickAdd
         ' Validations reports through booPassValidations rather than a return value.
         Call Validations()
         If booPassValidations = False Then Exit Sub
-        Call WriteData()
+        ' CheckAddToVehicleDB reads the make and model before WriteData clears them.
         Call CheckAddToVehicleDB()
+        Call WriteData()
         Me.Close()
     End Sub
 

@@ -350,8 +350,8 @@ Module modUtils
     End Function
 
     ''' <summary>
-    ''' Sets the field to the given number on every row of SettingsAi; the caller passes the already
-    ''' incremented value.
+    ''' Sets the field to the given number on every row of the Settings table of strPublicAppInitials;
+    ''' the caller passes the already incremented value.
     ''' </summary>
     Public Sub IncrementOrderNumber(ByVal FieldName As String, ByVal NewOrderNumber As Integer)
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name 'get error procedure name
@@ -361,7 +361,7 @@ Module modUtils
             Dim strUpdateOrderNumber As String
             conUpdateOrderNumber = New SqlCeConnection(strPublicConnectionString)
             conUpdateOrderNumber.Open()
-            strUpdateOrderNumber = "Update SettingsAi SET " & FieldName & " = " & NewOrderNumber
+            strUpdateOrderNumber = "Update Settings" & strPublicAppInitials & " SET " & FieldName & " = " & NewOrderNumber
 
             cmdUpdateOrderNumber = New SqlCeCommand(strUpdateOrderNumber, conUpdateOrderNumber)
             cmdUpdateOrderNumber.ExecuteNonQuery()

@@ -47,7 +47,11 @@ Namespace Global.System.Data.SqlServerCe
             If Not File.Exists(DataSource) Then
                 Throw New FileNotFoundException("The database file cannot be found. Check the path to the database. [ Data Source = " & DataSource & " ]", DataSource)
             End If
-            Inner = New SqliteConnection("Data Source=" & DataSource & ";Version=3;FailIfMissing=True")
+            ' As in SQL Server Compact, a reader left open on one connection must not stop another
+            ' connection from writing (the printout inserts its rows while it reads the items);
+            ' SQLite allows that only in WAL mode. Mono.Data.Sqlite sets the journal mode on every
+            ' open (Delete unless told), so it is named here.
+            Inner = New SqliteConnection("Data Source=" & DataSource & ";Version=3;FailIfMissing=True;Journal Mode=WAL")
             Inner.Open()
         End Sub
 

@@ -330,6 +330,7 @@ Public Class frmMain
         ' CheckLoginPingTime goes first so a stale row left on this machine is cleared before the
         ' duplicate count. PingLiveLogins then refreshes what is left.
         CheckLoginPingTime()
+        LogIn()
         CheckDuplicatedLogin()
         PingLiveLogins()
 

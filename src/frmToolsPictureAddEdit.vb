@@ -77,19 +77,21 @@ Public Class frmToolsPictureAddEdit
     End Sub
     Private Sub btnSaveAndClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveAndClose.Click
         If strPublicPictureAddEditCalledFrom = "frmCustomersAddEditVehicle" Then
-            ' A blank or whitespace name leaves the editor's picture as it was, so Remove followed
-            ' by Save does not clear it there.
+            ' A blank or whitespace name (after Remove) clears the editor's picture and its name.
             If Trim(strImageName) <> "" Then
                 frmCustomersAddEditVehicle.strImageName = strImageName
                 frmCustomersAddEditVehicle.PictureBox1.Image = Image.FromFile(My.Settings.PictureFolder & "\" & strImageName)
                 frmCustomersAddEditVehicle.PictureBox1.Visible = True
+            Else
+                frmCustomersAddEditVehicle.strImageName = ""
+                frmCustomersAddEditVehicle.PictureBox1.Image = Nothing
             End If
         End If
         Me.Close()
     End Sub
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         PictureBox1.Image = Nothing
-        ' Clearing the name is what stops Save from handing a picture back.
+        ' Clearing the name is what makes Save clear the editor's picture.
         strImageName = ""
     End Sub
 End Class

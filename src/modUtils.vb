@@ -744,24 +744,33 @@ Module modUtils
     End Sub
 
     ''' <summary>
-    ''' Process.Start opens the URL with the system's default handler; any failure shows one generic
-    ''' message.
+    ''' Process.Start opens the URL with the system's default handler; where that fails (Mono) the
+    ''' URL goes to xdg-open, and only when that fails too is one generic message shown.
     ''' </summary>
     Public Sub DisplayURL(ByVal URL As String)
         Try
             System.Diagnostics.Process.Start(URL)
         Catch
-            MsgBox("Cannot find website requested.", MsgBoxStyle.Information)
+            Try
+                System.Diagnostics.Process.Start("xdg-open", URL)
+            Catch
+                MsgBox("Cannot find website requested.", MsgBoxStyle.Information)
+            End Try
         End Try
     End Sub
     ''' <summary>
-    ''' A relative file name is resolved against the current working directory.
+    ''' A relative file name is resolved against the current working directory. Where Process.Start
+    ''' cannot open it (Mono) it goes to xdg-open, and only when that fails too is a message shown.
     ''' </summary>
     Public Sub RunExternalProgram(ByVal FileName As String)
         Try
             System.Diagnostics.Process.Start(FileName)
         Catch
-            MsgBox("Cannot find file requested.", MsgBoxStyle.Information)
+            Try
+                System.Diagnostics.Process.Start("xdg-open", FileName)
+            Catch
+                MsgBox("Cannot find file requested.", MsgBoxStyle.Information)
+            End Try
         End Try
     End Sub
     Public Sub ThisFeatureDisabledInExpressVersion()

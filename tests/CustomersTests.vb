@@ -51,7 +51,7 @@ Public Class CustomersTests
     End Sub
 
     <Fact>
-    Public Sub VehicleWithAPictureIsSavedAndThePictureShowsWhenReopened()
+    Public Sub VehicleWithAPictureIsSavedShowsWhenReopenedAndIsRemoved()
         StartProgram()
         My.MySettings.Default.PictureFolder = NewFolder()
         Dim source As String = Path.Combine(NewFolder(), "mustang.png")
@@ -59,7 +59,8 @@ Public Class CustomersTests
             bmp.Save(source, Imaging.ImageFormat.Png)
         End Using
         Dim vehicles As New List(Of Object)
-        Dim pickedShows, editorShows, dialogShows As Boolean
+        Dim saved As New List(Of Object)
+        Dim pickedShows, editorShows, dialogShows, removedShows, reopenedShows As Boolean
         WhenShown(Of frmCustomersMain)(
             Sub(f)
                 WhenShown(Of frmCustomersMod)(
@@ -96,6 +97,26 @@ Public Class CustomersTests
                                 v.btnClose.PerformClick()
                             End Sub)
                         m.btnEditVehicle.PerformClick()
+                        saved = Query("select ImageName from CustomersVehicles")
+                        ClickRow(m, m.DataGridView1, 0)
+                        ' Remove, then Save And Close, clears the editor's picture, and saving the vehicle its ImageName.
+                        WhenShown(Of frmCustomersAddEditVehicle)(
+                            Sub(v)
+                                WhenShown(Of frmToolsPictureAddEdit)(Sub(p)
+                                                                         p.btnRemove.PerformClick()
+                                                                         p.btnSaveAndClose.PerformClick()
+                                                                     End Sub)
+                                v.btnPicture.PerformClick()
+                                removedShows = v.PictureBox1.Image IsNot Nothing
+                                v.btnSaveAndClose.PerformClick()
+                            End Sub)
+                        m.btnEditVehicle.PerformClick()
+                        ClickRow(m, m.DataGridView1, 0)
+                        WhenShown(Of frmCustomersAddEditVehicle)(Sub(v)
+                                                                     reopenedShows = v.PictureBox1.Image IsNot Nothing
+                                                                     v.btnClose.PerformClick()
+                                                                 End Sub)
+                        m.btnEditVehicle.PerformClick()
                         m.btnSaveAndClose.PerformClick()
                     End Sub)
                 f.btnAdd.PerformClick()
@@ -103,10 +124,13 @@ Public Class CustomersTests
             End Sub)
         Run(Sub() My.MyProject.Forms.frmMain.btnCustomers.PerformClick())
         Assert.Equal(New Object() {"1967 Ford Mustang"}, vehicles.ToArray())
-        Assert.Equal(New Object() {"Ada Lovelace|mustang.png|AL 1815"}, Query("select c.FullName || '|' || v.ImageName || '|' || v.LicensePlate from CustomersVehicles v join CustomersMain c on c.ID = v.CustomerID").ToArray())
+        Assert.Equal(New Object() {"mustang.png"}, saved.ToArray())
+        Assert.Equal(New Object() {"Ada Lovelace||AL 1815"}, Query("select c.FullName || '|' || v.ImageName || '|' || v.LicensePlate from CustomersVehicles v join CustomersMain c on c.ID = v.CustomerID").ToArray())
         Assert.True(pickedShows, "the picked picture shows in the vehicle editor")
         Assert.True(editorShows, "the saved picture shows when the vehicle is edited")
         Assert.True(dialogShows, "the saved picture shows when the picture dialog opens again")
+        Assert.False(removedShows, "a removed picture is gone from the vehicle editor")
+        Assert.False(reopenedShows, "a removed picture does not show when the vehicle is edited again")
         Assert.Empty(Messages)
     End Sub
 

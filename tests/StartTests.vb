@@ -1,7 +1,7 @@
 Imports System.Data
 Imports System.Windows.Forms
 
-''' <summary>The build issue's jobs: first start, the makes and models list, and Help > About.</summary>
+''' <summary>The build issue's jobs: first start, the makes and models list, Help > About and Help > Help.</summary>
 Public Class StartTests
 
     <Fact>
@@ -25,6 +25,8 @@ Public Class StartTests
             End Sub)
         Assert.Equal("Restoration Helper   RenroVik.com", caption)
         Assert.Empty(Messages)
+        ' The started program has logged this session in: one LiveLogins row for its login and machine.
+        Assert.Equal(New Object() {"qerFwoL|" & Environment.MachineName}, Query("select LoginID || '|' || MachineName from LiveLogins").ToArray())
     End Sub
 
     <Fact>
@@ -73,5 +75,13 @@ Public Class StartTests
                                     End Sub)
         Run(Sub() ClickMenu(My.MyProject.Forms.frmMain.AboutToolStripMenuItem))
         Assert.Equal("ver. 1.0", version)
+    End Sub
+
+    <Fact>
+    Public Sub HelpHelpOpensTheManualInTheRunFolder()
+        StartProgram()
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RhManual.pdf"), "RhManual.pdf")
+        Run(Sub() ClickMenu(My.MyProject.Forms.frmMain.EULAToolStripMenuItem))
+        Assert.Empty(Messages)
     End Sub
 End Class

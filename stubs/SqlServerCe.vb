@@ -212,12 +212,18 @@ Namespace Global.System.Data.SqlServerCe
             Return inner
         End Function
 
+        ' Each SQLite command is disposed after its run, or when its reader closes: an undisposed
+        ' one keeps SQLite from closing its connection, so Close would leave the file open.
         Public Overrides Function ExecuteNonQuery() As Integer
-            Return Build().ExecuteNonQuery()
+            Using inner As SqliteCommand = Build()
+                Return inner.ExecuteNonQuery()
+            End Using
         End Function
 
         Public Overrides Function ExecuteScalar() As Object
-            Return Build().ExecuteScalar()
+            Using inner As SqliteCommand = Build()
+                Return inner.ExecuteScalar()
+            End Using
         End Function
 
         Public Shadows Function ExecuteReader() As SqlCeDataReader
@@ -225,7 +231,8 @@ Namespace Global.System.Data.SqlServerCe
         End Function
 
         Public Shadows Function ExecuteReader(ByVal behavior As CommandBehavior) As SqlCeDataReader
-            Return New SqlCeDataReader(Build().ExecuteReader(behavior))
+            Dim inner As SqliteCommand = Build()
+            Return New SqlCeDataReader(inner.ExecuteReader(behavior), inner)
         End Function
 
         Protected Overrides Function ExecuteDbDataReader(ByVal behavior As CommandBehavior) As DbDataReader
@@ -421,9 +428,11 @@ Namespace Global.System.Data.SqlServerCe
         Inherits DbDataReader
 
         Private ReadOnly inner As SqliteDataReader
+        Private ReadOnly command As SqliteCommand
 
-        Friend Sub New(ByVal reader As SqliteDataReader)
+        Friend Sub New(ByVal reader As SqliteDataReader, ByVal command As SqliteCommand)
             inner = reader
+            Me.command = command
         End Sub
 
         Public Overrides Function Read() As Boolean
@@ -436,6 +445,7 @@ Namespace Global.System.Data.SqlServerCe
 
         Public Overrides Sub Close()
             inner.Close()
+            command.Dispose()
         End Sub
 
         Default Public Overrides ReadOnly Property Item(ByVal ordinal As Integer) As Object

@@ -466,6 +466,7 @@ Public Class frmMain
             ' the LIKE queries search for.
             cmdPublic.Parameters.AddWithValue("@AppID", strPublicAppID)
             cmdPublic.ExecuteNonQuery()
+            conPublic.Close()
 
         Catch exError As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
@@ -496,6 +497,7 @@ Public Class frmMain
             cmdPublic.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
             cmdPublic.Parameters.AddWithValue("@MachineName", Environment.MachineName.ToString)
             cmdPublic.ExecuteNonQuery()
+            conPublic.Close()
 
         Catch exError As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & exError.Message & " ")
@@ -545,6 +547,7 @@ Public Class frmMain
 
                         cmdPublic2 = New SqlCeCommand(strSQL2, conPublic2)
                         cmdPublic2.ExecuteNonQuery()
+                        conPublic2.Close()
 
                     Catch exError As Exception
                         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
@@ -668,6 +671,7 @@ Public Class frmMain
                     cmdPublic2.Parameters.AddWithValue("@Category", rdrPublic("Category"))
                     cmdPublic2.Parameters.AddWithValue("@SubCategory", rdrPublic("SubCategory"))
                     cmdPublic2.ExecuteNonQuery()
+                    conPublic2.Close()
                 Catch exError As Exception
                     LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & exError.Message & " ")
 
@@ -716,14 +720,21 @@ Public Class frmMain
                     conPublic2.Open()
 
                     strSQL2 = "Insert into tmpOrderPartNames ("
+                    strSQL2 = strSQL2 & "PartName, "
+                    strSQL2 = strSQL2 & "Category, "
                     strSQL2 = strSQL2 & "SubCategory"
                     strSQL2 = strSQL2 & ") Values ("
 
+                    strSQL2 += "@PartName,"
+                    strSQL2 += "@Category,"
                     strSQL2 += "@SubCategory)"
 
                     cmdPublic2 = New SqlCeCommand(strSQL2, conPublic2)
+                    cmdPublic2.Parameters.AddWithValue("@PartName", rdrPublic("PartName"))
+                    cmdPublic2.Parameters.AddWithValue("@Category", rdrPublic("Category"))
                     cmdPublic2.Parameters.AddWithValue("@SubCategory", rdrPublic("SubCategory"))
                     cmdPublic2.ExecuteNonQuery()
+                    conPublic2.Close()
                 Catch exError As Exception
                     LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & exError.Message & " ")
 
@@ -781,6 +792,7 @@ Public Class frmMain
                     cmdPublicNI2.Parameters.AddWithValue("@Category", rdrPublicNI("Category"))
                     cmdPublicNI2.Parameters.AddWithValue("@SubCategory", rdrPublicNI("SubCategory"))
                     cmdPublicNI2.ExecuteNonQuery()
+                    conPublicNI2.Close()
                 Catch exError As Exception
                     LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & exError.Message & " ")
 

@@ -223,8 +223,10 @@ Public Class frmOrdersMain
                 cn.Open()
                 cmd = New SqlCeCommand(strSQL, cn)
                 cmd.ExecuteNonQuery()
+                cn.Close()
 
             Catch ex As Exception
+                cn.Close()
                 LogError(Me.Name.ToString + ": " + strPublicProcedureName + ": " + ex.Message + " ")
             End Try
 
@@ -346,7 +348,7 @@ Public Class frmOrdersMain
             btnPrint.Enabled = True
             booOpenInvoice = True
         Else
-            booOpenInvoice = True
+            booOpenInvoice = False
             btnPrint.Enabled = True
         End If
         radClosedInvoices.Cursor = Cursors.WaitCursor

@@ -6,6 +6,8 @@ Public Class frmOrdersNotes
     Dim cmd As SqlCeCommand
     Dim dr As SqlCeDataReader
     Dim cb As SqlCeCommandBuilder
+    ''' <summary>Set by WriteData: False when the update failed, so the dialog stays open.</summary>
+    Dim booSaved As Boolean
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
@@ -14,7 +16,7 @@ Public Class frmOrdersNotes
         ' Empty text never reaches WriteData, so existing notes can't be cleared to blank here.
         If txtNotes.Text <> "" Then
             WriteData()
-            Me.Close()
+            If booSaved = True Then Me.Close()
         Else
             MsgBox("No notes entered.", MsgBoxStyle.Information)
         End If
@@ -23,6 +25,7 @@ Public Class frmOrdersNotes
 
     Private Sub WriteData()
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
+        booSaved = False
         Try
             cn = New SqlCeConnection(strPublicConnectionString)
             cn.Open()
@@ -30,10 +33,13 @@ Public Class frmOrdersNotes
             cmd = New SqlCeCommand(strSQL, cn)
             cmd.Parameters.AddWithValue("@Notes", txtNotes.Text)
             cmd.ExecuteNonQuery()
+            cn.Close()
+            booSaved = True
 
         Catch ex As Exception
-            ' Errors are only logged, so the caller still closes the dialog and the edit is lost
-            ' without notice.
+            ' LogError shows the error; booSaved stays False, so the dialog stays open with the
+            ' notes typed.
+            cn.Close()
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
     End Sub

@@ -90,6 +90,8 @@ Public Class frmOrdersVehiclesQuickAdd
         ' CheckAddToVehicleDB reads the make and model before WriteData clears them.
         Call CheckAddToVehicleDB()
         Call WriteData()
+        ' WriteData clears booPassValidations when the update fails; the form then stays open.
+        If booPassValidations = False Then Exit Sub
         Me.Close()
     End Sub
 
@@ -146,6 +148,7 @@ Public Class frmOrdersVehiclesQuickAdd
             SQLConCustomersVehicleWrite.Close()
             Call ClearFields()
         Catch ex As Exception
+            booPassValidations = False
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name 'populate variable with current sub or function name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ") 'report and log error
         End Try
@@ -174,11 +177,15 @@ Public Class frmOrdersVehiclesQuickAdd
             If SQLRdrDupCheck.Read = True Then
                 MsgBox("Duplicate License Plate.", MsgBoxStyle.Information)
                 booPassValidations = False
+                SQLRdrDupCheck.Close()
+                SQLConDupCheck.Close()
                 Exit Sub
             End If
             SQLRdrDupCheck.Close()
             SQLConDupCheck.Close()
         Catch ex As Exception
+            ' Without the check the save does not go ahead.
+            booPassValidations = False
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name 'populate variable with current sub or function name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ") 'report and log error
         End Try
@@ -233,6 +240,7 @@ Public Class frmOrdersVehiclesQuickAdd
             SQLCmdCheckVehicle.Parameters.AddWithValue("@Make", cmbMake.Text)
             SQLCmdCheckVehicle.Parameters.AddWithValue("@Model", cmbModel.Text)
             SQLCmdCheckVehicle.ExecuteNonQuery()
+            SQLConCheckVehicle.Close()
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ") 'report and log error
         End Try

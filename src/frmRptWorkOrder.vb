@@ -298,9 +298,10 @@ Public Class frmRptWorkOrder
             While dr9.Read
 
                 ' The quantity is the sum of the five location quantities. For example 2, 0, 1,
-                ' empty and null give 2+0+1+0+0 = 3, because Val turns empty and null into 0.
+                ' empty and null give 2+0+1+0+0 = 3, because Val turns empty and null into 0; a
+                ' blank price likewise gives 0.
                 intPartsSearch = Val("" & dr9("Loc1PartQty")) + Val("" & dr9("Loc2PartQty")) + Val("" & dr9("Loc3PartQty")) + Val("" & dr9("Loc4PartQty")) + Val("" & dr9("Loc5PartQty"))
-                WriteReportInfo("Parts", intOrderID, datDate, intOrderNumber, strComBusinessName, strComStreet, strComCityStatePostalCode, strComPhone, strComEmail, strComWebsite, strCustName, strCustStreet, strCustCityStatePostalCode, strCustEmail, strYrMkMod, strVIN, strLicense, strMileage, strTaxName1, strTaxName2, 0, 0, 0, 0, 0, 0, 0, 0, strSymptoms, strPaidText, strFooter, "" & dr9("ItemCode"), "" & dr9("ItemName"), "" & dr9("TotalPrice"), "" & dr9("SinglePrice"), intPartsSearch)
+                WriteReportInfo("Parts", intOrderID, datDate, intOrderNumber, strComBusinessName, strComStreet, strComCityStatePostalCode, strComPhone, strComEmail, strComWebsite, strCustName, strCustStreet, strCustCityStatePostalCode, strCustEmail, strYrMkMod, strVIN, strLicense, strMileage, strTaxName1, strTaxName2, 0, 0, 0, 0, 0, 0, 0, 0, strSymptoms, strPaidText, strFooter, "" & dr9("ItemCode"), "" & dr9("ItemName"), Val("" & dr9("TotalPrice")), Val("" & dr9("SinglePrice")), intPartsSearch)
             End While
             dr9.Close()
             cn9.Close()
@@ -362,7 +363,7 @@ Public Class frmRptWorkOrder
             While dr10.Read
                 Dim intPartsSearch As Integer
                 intPartsSearch = Val("" & dr10("Loc1PartQty")) + Val("" & dr10("Loc2PartQty")) + Val("" & dr10("Loc3PartQty")) + Val("" & dr10("Loc4PartQty")) + Val("" & dr10("Loc5PartQty"))
-                WriteReportInfo("FuelOil", intOrderID, datDate, intOrderNumber, strComBusinessName, strComStreet, strComCityStatePostalCode, strComPhone, strComEmail, strComWebsite, strCustName, strCustStreet, strCustCityStatePostalCode, strCustEmail, strYrMkMod, strVIN, strLicense, strMileage, strTaxName1, strTaxName2, 0, 0, 0, 0, 0, 0, 0, 0, strSymptoms, strPaidText, strFooter, "" & dr10("ItemCode"), "" & dr10("ItemName"), "" & dr10("TotalPrice"), "" & dr10("SinglePrice"), intPartsSearch)
+                WriteReportInfo("FuelOil", intOrderID, datDate, intOrderNumber, strComBusinessName, strComStreet, strComCityStatePostalCode, strComPhone, strComEmail, strComWebsite, strCustName, strCustStreet, strCustCityStatePostalCode, strCustEmail, strYrMkMod, strVIN, strLicense, strMileage, strTaxName1, strTaxName2, 0, 0, 0, 0, 0, 0, 0, 0, strSymptoms, strPaidText, strFooter, "" & dr10("ItemCode"), "" & dr10("ItemName"), Val("" & dr10("TotalPrice")), Val("" & dr10("SinglePrice")), intPartsSearch)
             End While
             dr10.Close()
             cn10.Close()
@@ -423,8 +424,8 @@ Public Class frmRptWorkOrder
             CustomerCityStatePostalCode = "."
         End If
         'Connect to Db
+        Dim cnAdd As New SqlCeConnection(strPublicConnectionString)
         Try
-            Dim cnAdd As New SqlCeConnection(strPublicConnectionString)
             cnAdd.Open()
             strSQL = "Insert into rptRepairOrderAll("
             strSQL = strSQL & "OrderNumber, "
@@ -515,7 +516,7 @@ Public Class frmRptWorkOrder
             cmdAdd.Parameters.AddWithValue("@TTLParts", TTLParts)
             cmdAdd.Parameters.AddWithValue("@TTLTax1", TTLTax1)
             cmdAdd.Parameters.AddWithValue("@TTLTax2", TTLTax2)
-            cmdAdd.Parameters.AddWithValue("@TTLTTL", TTLTotal)
+            cmdAdd.Parameters.AddWithValue("@TTLTTL", TTLTTL)
             ' Symptoms, Footer and Notes are typed NText to match their ntext columns.
             ' AddWithValue would infer nvarchar, which SQL Server Compact caps at 4000 characters,
             ' so longer text needs the explicit type.
@@ -532,6 +533,7 @@ Public Class frmRptWorkOrder
             cnAdd.Close()
 
         Catch ex As Exception
+            cnAdd.Close()
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
@@ -615,6 +617,7 @@ Public Class frmRptWorkOrder
             cn20.Open()
             cmd20 = New SqlCeCommand(strSQL, cn20)
             cmd20.ExecuteNonQuery()
+            cn20.Close()
 
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")

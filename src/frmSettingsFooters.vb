@@ -11,8 +11,8 @@ Public Class frmSettingsFooters
 
     Dim strSQL As String
     ''' <summary>
-    ''' Set only by Validations and read by the Save And Close handler; False means nothing is
-    ''' written and the form stays open.
+    ''' Set by Validations and read by the Save And Close handler; False means nothing is written
+    ''' and the form stays open. WriteData clears it when the write fails.
     ''' </summary>
     Dim booPassValidations As Boolean
 
@@ -35,9 +35,9 @@ Public Class frmSettingsFooters
             ' WriteData must run before Me.Close, because closing raises FormClosing, which
             ' empties txtFooter; saving afterwards would store an empty string.
             Call WriteData()
-            ' The form closes even when the write failed, since WriteData logs its errors instead
-            ' of raising them.
-            Me.Close()
+            ' A failed write has shown its error and cleared booPassValidations, so the form stays
+            ' open with the text typed.
+            If booPassValidations = True Then Me.Close()
         End If
     End Sub
 #End Region
@@ -67,16 +67,16 @@ Public Class frmSettingsFooters
             Try
                 cn = New SqlServerCE.SqlCeConnection(strPublicConnectionString)
                 cn.Open()
-                ' The update has no WHERE clause, so it sets the column in every row of
-                ' SettingsMain.
-                strSQL = "Update SettingsMain SET EstimateFooter=@Footer"
+                ' The update has no WHERE clause, so it sets the column in every row of the
+                ' Settings table of these initials, which ReadData reads.
+                strSQL = "Update Settings" & strPublicAppInitials & " SET EstimateFooter=@Footer"
 
                 cmd = New SqlServerCE.SqlCeCommand(strSQL, cn)
                 cmd.Parameters.AddWithValue("@Footer", Me.txtFooter.Text)
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
-                ' Failures are only logged; the user sees no message and the old footer stays in
-                ' place.
+                booPassValidations = False
+                ' LogError shows the failure; the old footer stays in place.
                 Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
         ElseIf frmSettingsMain.strFooterType = "repair order" Then
@@ -89,60 +89,63 @@ Public Class frmSettingsFooters
                 cmd.Parameters.AddWithValue("@Footer", Me.txtFooter.Text)
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
+                booPassValidations = False
                 Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
         ElseIf frmSettingsMain.strFooterType = "repair order 2" Then
             Try
                 cn = New SqlServerCE.SqlCeConnection(strPublicConnectionString)
                 cn.Open()
-                ' This type is stored in SettingsFooters, not SettingsMain like the others.
-                strSQL = "Update SettingsFooters SET RepairOrder2=@Footer"
+                strSQL = "Update Settings" & strPublicAppInitials & " SET RepairOrderMessage2=@Footer"
 
                 cmd = New SqlServerCE.SqlCeCommand(strSQL, cn)
                 cmd.Parameters.AddWithValue("@Footer", Me.txtFooter.Text)
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
+                booPassValidations = False
                 Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
         ElseIf frmSettingsMain.strFooterType = "invoice" Then
-            'Writing Default To SettingsAi
             Try
                 cn = New SqlServerCE.SqlCeConnection(strPublicConnectionString)
                 cn.Open()
-                ' Sets InvoiceFooter in every row of SettingsAi.
-                strSQL = "Update SettingsAi SET InvoiceFooter=@Footer"
+                strSQL = "Update Settings" & strPublicAppInitials & " SET InvoiceFooter=@Footer"
 
                 cmd = New SqlServerCE.SqlCeCommand(strSQL, cn)
                 cmd.Parameters.AddWithValue("@Footer", Me.txtFooter.Text)
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
+                booPassValidations = False
                 Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
         ElseIf frmSettingsMain.strFooterType = "pay receipt" Then
             Try
                 cn = New SqlServerCE.SqlCeConnection(strPublicConnectionString)
                 cn.Open()
-                strSQL = "Update SettingsMain SET PaymentReceiptFooter=@Footer"
+                strSQL = "Update Settings" & strPublicAppInitials & " SET PaymentReceiptMessage=@Footer"
 
                 cmd = New SqlServerCE.SqlCeCommand(strSQL, cn)
                 cmd.Parameters.AddWithValue("@Footer", Me.txtFooter.Text)
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
+                booPassValidations = False
                 Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
         ElseIf frmSettingsMain.strFooterType = "return" Then
             Try
                 cn = New SqlServerCE.SqlCeConnection(strPublicConnectionString)
                 cn.Open()
-                strSQL = "Update SettingsMain SET ReturnFooter=@Footer"
+                strSQL = "Update Settings" & strPublicAppInitials & " SET ReturnFooter=@Footer"
 
                 cmd = New SqlServerCE.SqlCeCommand(strSQL, cn)
                 cmd.Parameters.AddWithValue("@Footer", Me.txtFooter.Text)
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
+                booPassValidations = False
                 Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
         End If
+        cn.Close()
     End Sub
 #End Region
 
@@ -183,13 +186,12 @@ Public Class frmSettingsFooters
 
         ' A branch runs only when strFooterType equals one of these strings; otherwise the box is
         ' left as it is, empty after a previous close.
-        If frmSettingsMain.strFooterType = "Estimate" Then
-            'Reading Default From SettingsAi
+        If frmSettingsMain.strFooterType = "estimate" Then
             Try
                 Dim cn4 As New SqlServerCE.SqlCeConnection
                 Dim cmd4 As SqlServerCE.SqlCeCommand
                 Dim dr4 As SqlServerCE.SqlCeDataReader
-                strSQL = "SELECT EstimateFooter from SettingsAi"
+                strSQL = "SELECT EstimateFooter from Settings" & strPublicAppInitials
 
                 cn4 = New SqlServerCE.SqlCeConnection(strPublicConnectionString)
                 cn4.Open()
@@ -232,13 +234,12 @@ Public Class frmSettingsFooters
             Catch ex As Exception
                 Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
-        ElseIf frmSettingsMain.strFooterType = "Repair Order 2" Then
-            'Reading Default From SettingsAi
+        ElseIf frmSettingsMain.strFooterType = "repair order 2" Then
             Try
                 Dim cn4 As New SqlServerCE.SqlCeConnection
                 Dim cmd4 As SqlServerCE.SqlCeCommand
                 Dim dr4 As SqlServerCE.SqlCeDataReader
-                strSQL = "SELECT RepairOrder2Footer from SettingsAi"
+                strSQL = "SELECT RepairOrderMessage2 from Settings" & strPublicAppInitials
 
                 cn4 = New SqlServerCE.SqlCeConnection(strPublicConnectionString)
                 cn4.Open()
@@ -246,7 +247,7 @@ Public Class frmSettingsFooters
                 dr4 = cmd4.ExecuteReader()
 
                 If dr4.Read = True Then
-                    Me.txtFooter.Text = "" & dr4.Item("RepairOrder2Footer")
+                    Me.txtFooter.Text = "" & dr4.Item("RepairOrderMessage2")
                 End If
 
                 dr4.Close()
@@ -255,12 +256,11 @@ Public Class frmSettingsFooters
                 Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
         ElseIf frmSettingsMain.strFooterType = "invoice" Then
-            'Reading Default From SettingsAi
             Try
                 Dim cn44 As New SqlServerCE.SqlCeConnection
                 Dim cmd44 As SqlServerCE.SqlCeCommand
                 Dim dr44 As SqlServerCE.SqlCeDataReader
-                strSQL = "SELECT InvoiceFooter from SettingsAi"
+                strSQL = "SELECT InvoiceFooter from Settings" & strPublicAppInitials
 
                 cn44 = New SqlServerCE.SqlCeConnection(strPublicConnectionString)
                 cn44.Open()
@@ -276,13 +276,12 @@ Public Class frmSettingsFooters
             Catch ex As Exception
                 Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
-        ElseIf frmSettingsMain.strFooterType = "Pay Receipt" Then
-            'Reading Default From SettingsAi
+        ElseIf frmSettingsMain.strFooterType = "pay receipt" Then
             Try
                 Dim cn444 As New SqlServerCE.SqlCeConnection
                 Dim cmd444 As SqlServerCE.SqlCeCommand
                 Dim dr444 As SqlServerCE.SqlCeDataReader
-                strSQL = "SELECT PaymentReceiptFooter from SettingsAi"
+                strSQL = "SELECT PaymentReceiptMessage from Settings" & strPublicAppInitials
 
                 cn444 = New SqlServerCE.SqlCeConnection(strPublicConnectionString)
                 cn444.Open()
@@ -290,7 +289,7 @@ Public Class frmSettingsFooters
                 dr444 = cmd444.ExecuteReader()
 
                 If dr444.Read = True Then
-                    Me.txtFooter.Text = "" & dr444.Item("PaymentReceiptFooter")
+                    Me.txtFooter.Text = "" & dr444.Item("PaymentReceiptMessage")
                 End If
 
                 dr444.Close()
@@ -298,13 +297,12 @@ Public Class frmSettingsFooters
             Catch ex As Exception
                 Call LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
-        ElseIf frmSettingsMain.strFooterType = "Invoice" Then
-            'Reading Default From SettingsAi
+        ElseIf frmSettingsMain.strFooterType = "return" Then
             Try
                 Dim cn4 As New SqlServerCE.SqlCeConnection
                 Dim cmd4 As SqlServerCE.SqlCeCommand
                 Dim dr4 As SqlServerCE.SqlCeDataReader
-                strSQL = "SELECT InvoiceFooter from SettingsAi"
+                strSQL = "SELECT ReturnFooter from Settings" & strPublicAppInitials
 
                 cn4 = New SqlServerCE.SqlCeConnection(strPublicConnectionString)
                 cn4.Open()
@@ -312,7 +310,7 @@ Public Class frmSettingsFooters
                 dr4 = cmd4.ExecuteReader()
 
                 If dr4.Read = True Then
-                    Me.txtFooter.Text = "" & dr4.Item("InvoiceFooter")
+                    Me.txtFooter.Text = "" & dr4.Item("ReturnFooter")
                 End If
 
                 dr4.Close()

@@ -4,6 +4,8 @@ Public Class frmToolsPictureAddEdit
         Me.Close()
     End Sub
     Private Sub frmToolsPictureAddEdit_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Disposing the picture releases the file it was loaded from.
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = Nothing
     End Sub
     Private Sub frmPictureAddEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -58,9 +60,9 @@ Public Class frmToolsPictureAddEdit
     End Sub
     Private Sub WriteMainImage()
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
+        Dim cnAccess As New SqlServerCe.SqlCeConnection
         Try
             Dim objCommand As SqlServerCe.SqlCeCommand
-            Dim cnAccess As New SqlServerCe.SqlCeConnection
             cnAccess = New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             cnAccess.Open()
 
@@ -71,7 +73,9 @@ Public Class frmToolsPictureAddEdit
             ' A name that was never set is written as an empty string.
             objCommand.Parameters.AddWithValue("@MainImageName", If(strImageName, ""))
             objCommand.ExecuteNonQuery()
+            cnAccess.Close()
         Catch ex As Exception
+            cnAccess.Close()
             modUtils.LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
     End Sub
@@ -90,6 +94,7 @@ Public Class frmToolsPictureAddEdit
         Me.Close()
     End Sub
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = Nothing
         ' Clearing the name is what makes Save clear the editor's picture.
         strImageName = ""

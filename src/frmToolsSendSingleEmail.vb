@@ -17,29 +17,31 @@ Public Class frmToolsSendSingleEmail
             strPassword = GetStringSetting("SettingsMain", "EmailPassword")
             strSMTPHost = GetStringSetting("SettingsMain", "SMTPHost")
 
-            Dim myMessage As New System.Net.Mail.MailMessage
-            Dim mySMTP As New SmtpClient(strSMTPHost)
-            Dim myNetworkCreds = New System.Net.NetworkCredential(strFromAddress, strPassword)
+            ' Using disposes the message and the client after the send, or when it throws.
+            Using myMessage As New System.Net.Mail.MailMessage, mySMTP As New SmtpClient(strSMTPHost)
+                Dim myNetworkCreds = New System.Net.NetworkCredential(strFromAddress, strPassword)
 
-            mySMTP.UseDefaultCredentials = False
-            mySMTP.Credentials = myNetworkCreds
+                mySMTP.UseDefaultCredentials = False
+                mySMTP.Credentials = myNetworkCreds
 
-            ' MailAddress throws on an empty or malformed address, and the empty Catch below means
-            ' the user sees no message.
-            myMessage.To.Add(New System.Net.Mail.MailAddress(txtEmailAddress.Text))
-            myMessage.From = New System.Net.Mail.MailAddress(strFromAddress)
+                ' MailAddress throws on an empty or malformed address; the Catch below shows the error.
+                myMessage.To.Add(New System.Net.Mail.MailAddress(txtEmailAddress.Text))
+                myMessage.From = New System.Net.Mail.MailAddress(strFromAddress)
 
-            Dim info As FileVersionInfo = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location)
+                Dim info As FileVersionInfo = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location)
 
-            myMessage.Subject = txtSubject.Text
-            myMessage.Body = txtMessage.Text
-            info = Nothing
-            ' The string "False" converts to the Boolean False, so the body is sent as plain text.
-            myMessage.IsBodyHtml = "False"
+                myMessage.Subject = txtSubject.Text
+                myMessage.Body = txtMessage.Text
+                info = Nothing
+                ' The string "False" converts to the Boolean False, so the body is sent as plain text.
+                myMessage.IsBodyHtml = "False"
 
-            mySMTP.Host = strSMTPHost
-            mySMTP.Send(myMessage)
+                mySMTP.Host = strSMTPHost
+                mySMTP.Send(myMessage)
+            End Using
         Catch ex As Exception
+            strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
     End Sub
     Private Sub frmToolsSendSingleEmail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load

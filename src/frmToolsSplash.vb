@@ -192,14 +192,15 @@ Public Class frmToolsSplash
     ''' <summary>
     ''' Returns True unless opening the connection or running the query throws. An empty
     ''' SettingsMain still counts as valid. With Option Strict Off the result is typed Object.
+    ''' The connection is closed either way.
     ''' </summary>
     Private Function ValidDBConnection()
         Dim strQuery As String
         ValidDBConnection = True
+        Dim cn As New SqlCeConnection(strPublicConnectionString)
 
         Try
             strQuery = "Select ID from SettingsMain"
-            Dim cn As New SqlCeConnection(strPublicConnectionString)
             cn.Open()
             Dim cmd As New SqlCeCommand(strQuery, cn)
             Dim dr As SqlCeDataReader = cmd.ExecuteReader
@@ -208,6 +209,7 @@ Public Class frmToolsSplash
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
             ValidDBConnection = False
         End Try
 
@@ -340,6 +342,7 @@ Public Class frmToolsSplash
 
             cmd = New SqlCeCommand(strQuery, cn)
             cmd.ExecuteNonQuery()
+            cn.Close()
         Catch ex As Exception
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString() & ": " & strPublicProcedureName & ": " & ex.Message & " ")
@@ -446,6 +449,7 @@ Public Class frmToolsSplash
 
             cmd = New SqlCeCommand(strQuery, cn)
             cmd.ExecuteNonQuery()
+            cn.Close()
         Catch ex As Exception
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString() & ": " & strPublicProcedureName & ": " & ex.Message & " ")

@@ -14,7 +14,7 @@ Public Class frmToolsVehicleMakesAndModels
     Dim booGridClicked As Boolean
     ''' <summary>
     ''' Set by Validations and read by btnAdd_Click right after, so it only means something once
-    ''' Validations has run.
+    ''' Validations has run. WriteData clears it when the insert fails.
     ''' </summary>
     Dim booPassValidations As Boolean
     Public strSQL As String
@@ -77,6 +77,8 @@ Public Class frmToolsVehicleMakesAndModels
         If booPassValidations = True Then
 
             WriteData()
+            ' A failed insert has shown its error; the typed make and model stay for another try.
+            If booPassValidations = False Then Exit Sub
             ClearFields()
             FillDataGrid()
             MsgBox("Vehicle Added.")
@@ -121,7 +123,10 @@ Public Class frmToolsVehicleMakesAndModels
             cmd.Parameters.AddWithValue("@Make", txtMake.Text)
             cmd.Parameters.AddWithValue("@Model", txtModel.Text)
             cmd.ExecuteNonQuery()
+            cn.Close()
         Catch ex As Exception
+            cn.Close()
+            booPassValidations = False
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
         PauseTime(0)
@@ -154,19 +159,21 @@ Public Class frmToolsVehicleMakesAndModels
             cn.Open()
             cmd = New SqlCeCommand(strSQL, cn)
             cmd.ExecuteNonQuery()
+            cn.Close()
 
         Catch ex As Exception
+            cn.Close()
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
 
         FillDataGrid()
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+    Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Try
             ' Clicking the third row gives index 2, and the ID is then read from hidden column 0
             ' of that row. Any error, such as a cell with no value, leaves the ID at 0. This event
-            ' fires only when a cell's content is clicked.
+            ' fires for a click anywhere in a cell, blank space and the row header included.
             intCurrentRowDBID = CInt(DataGridView1.CurrentRow.Index.ToString)
             intCurrentRowDBID = DataGridView1.Item(0, intCurrentRowDBID).Value
         Catch ex As Exception

@@ -48,7 +48,7 @@ Module modCreateVehicles
 
         WriteMakeModel("Acura", "Vigor")
 
-        WriteMakeModel("Acura", "Alfetta")
+        WriteMakeModel("Alfa Romeo", "Alfetta")
 
         WriteMakeModel("Alfa Romeo", "Berlina")
 
@@ -58,7 +58,7 @@ Module modCreateVehicles
 
         WriteMakeModel("Alfa Romeo", "Spider")
 
-        WriteMakeModel("Alfa Romeo", "80")
+        WriteMakeModel("Audi", "80")
 
         WriteMakeModel("Audi", "90")
 
@@ -378,9 +378,9 @@ Module modCreateVehicles
 
         WriteMakeModel("Jeep", "Wrangler")
 
-        WriteMakeModel("Jeep", "Discovery")
+        WriteMakeModel("Land Rover", "Discovery")
 
-        WriteMakeModel("Land Rover", "ES250")
+        WriteMakeModel("Lexus", "ES250")
 
         WriteMakeModel("Lexus", "ES300")
 
@@ -400,7 +400,7 @@ Module modCreateVehicles
 
         WriteMakeModel("Lincoln", "Town Car")
 
-        WriteMakeModel("Lincoln", "Elan")
+        WriteMakeModel("Lotus", "Elan")
 
         WriteMakeModel("Lotus", "Espirit")
 
@@ -436,7 +436,7 @@ Module modCreateVehicles
 
         WriteMakeModel("Mazda", "MX6")
 
-        WriteMakeModel("Mazda", "280")
+        WriteMakeModel("Mercedes", "280")
 
         WriteMakeModel("Mercedes", "280C")
 

@@ -5,11 +5,11 @@ Module modDataAccess
 
     ''' <summary>
     ''' Runs the SQL text exactly as given, with no parameters. Errors are logged under
-    ''' ProcedureName and never rethrown.
+    ''' ProcedureName and never rethrown, and the connection is closed either way.
     ''' </summary>
     Public Sub RunSQL(ByVal SQL As String, ByVal ProcedureName As String)
+        Dim cn As New SqlCeConnection
         Try
-            Dim cn As New SqlCeConnection
             Dim cmd As New SqlCeCommand
 
             cn = New SqlCeConnection(strPublicConnectionString)
@@ -19,6 +19,7 @@ Module modDataAccess
             cmd.ExecuteNonQuery()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
             LogError(ProcedureName & ": " & ex.Message & " ")
         End Try
     End Sub

@@ -182,12 +182,12 @@ Module modUtils
     End Function
 
     ''' <summary>
-    ''' Any failure, such as a missing table, is silently ignored.
+    ''' Any failure, such as a missing table, is silently ignored; the connection is closed either way.
     ''' </summary>
     Public Sub PublicDropTable(ByVal TableName As String)
+        Dim conDropTable As New SqlCeConnection
         Try
             Dim cmdDropTable As New SqlCeCommand
-            Dim conDropTable As New SqlCeConnection
             Dim strDropTable As String
 
             strDropTable = "DROP TABLE " & TableName
@@ -205,6 +205,7 @@ Module modUtils
         Catch ex As Exception
 
         End Try
+        conDropTable.Close()
     End Sub
 
     Public Sub ExpressVersion()
@@ -365,6 +366,7 @@ Module modUtils
 
             cmdUpdateOrderNumber = New SqlCeCommand(strUpdateOrderNumber, conUpdateOrderNumber)
             cmdUpdateOrderNumber.ExecuteNonQuery()
+            conUpdateOrderNumber.Close()
 
         Catch ex As Exception
             LogError("modUtils: " & strPublicProcedureName & ": " & ex.Message & " ") 'log error
@@ -419,6 +421,7 @@ Module modUtils
             cmdUpdateSetting = New SqlCeCommand(strUpdateSetting, conUpdateSetting)
             cmdUpdateSetting.Parameters.AddWithValue("@Value", "" & Value)
             cmdUpdateSetting.ExecuteNonQuery()
+            conUpdateSetting.Close()
 
         Catch ex As Exception
             LogError("modUtils: " & strPublicProcedureName & ": " & ex.Message & " ") 'log error
@@ -437,6 +440,7 @@ Module modUtils
             strUpdateSetting = "Update " & Tablename & " SET " & Fieldname & " = '" & Value & "'"
             cmdUpdateSetting = New SqlCeCommand(strUpdateSetting, conUpdateSetting)
             cmdUpdateSetting.ExecuteNonQuery()
+            conUpdateSetting.Close()
 
         Catch ex As Exception
             LogError("modUtils: " & strPublicProcedureName & ": " & ex.Message & " ") 'log error
@@ -875,6 +879,9 @@ Module modUtils
     ''' </summary>
     Public Sub RemoveAppID(ByVal TableName As String, ByVal RecordID As Integer) 'removes the current appid from the record
         Try
+            ' An empty list means the row is missing or could not be read; nothing is written then.
+            Dim strAppIDList As String = GetAppIDForRemove(TableName, RecordID)
+            If strAppIDList = "" Then Exit Sub
             Dim cmdRemoveAppID As SqlCeCommand
             Dim conRemoveAppID As New SqlCeConnection
             Dim strUpdateAppIDList As String
@@ -888,15 +895,15 @@ Module modUtils
             cmdRemoveAppID = New SqlCeCommand(strUpdateAppIDList, conRemoveAppID)
             ' If the current ID is not in the list, Replace leaves it unchanged and the same value
             ' is written back.
-            cmdRemoveAppID.Parameters.AddWithValue("@AppID", "" & Replace(GetAppIDForRemove(TableName, RecordID), strPublicAppID, ""))
+            cmdRemoveAppID.Parameters.AddWithValue("@AppID", "" & Replace(strAppIDList, strPublicAppID, ""))
             cmdRemoveAppID.ExecuteNonQuery()
+            conRemoveAppID.Close()
         Catch ex As Exception
             LogError("modUtils: " & strPublicProcedureName & ": " & ex.Message & " ") 'log error
         End Try
     End Sub
     ''' <summary>
-    ''' Returns "" when the row is missing or the query fails, which makes RemoveAppID write an
-    ''' empty list.
+    ''' Returns "" when the row is missing or the query fails, and RemoveAppID then writes nothing.
     ''' </summary>
     Public Function GetAppIDForRemove(ByVal TableName As String, ByVal RecordID As Integer) 'returns the appid list of the record
         GetAppIDForRemove = ""
@@ -957,9 +964,10 @@ Module modUtils
             conInsertFieldName.Close()
 
         Catch ex As Exception
-            ' An insert failure only shows a message; the lookup below still runs and may find an
-            ' older placeholder row or return 0.
+            ' An insert failure shows a message and returns 0, so no older placeholder row is
+            ' handed back.
             MsgBox(ex.Message)
+            Exit Function
         End Try
 
         ' A zero-second pause just yields the rest of the thread's time slice before the lookup.
@@ -1083,8 +1091,8 @@ Module modUtils
         Catch ex As Exception
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name 'get error procedure name
             strLogError = strPublicProcedureName & ": " & ex.Message & " "
-            MsgBox(strLogError)
-            WriteLogFileEntry(strLogError)
+            ' LogError shows the message and writes it to the error log, not back to this file.
+            LogError(strLogError)
         End Try
 
     End Sub

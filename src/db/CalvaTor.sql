@@ -18,7 +18,7 @@ CREATE TABLE SettingsRh (
   PrintReceipts bit, PrintInvoices bit, UseCategories bit, PrintPartCondition bit,
   CurrentEstimateNumber int, CurrentPartialPaymentNumber int, CurrentRepairOrderNumber int, CurrentInvoiceNumber int,
   EnableOnlineRepairHistory bit, EnableOnlineRepairStatus bit, PrintPartNumbers bit,
-  RepairOrderMessage2 ntext, PrimaryPartsLocation nvarchar(50), PaymentReceiptMessage ntext, PartLoc1 nvarchar(50), GSTTPS nvarchar(50),
+  RepairOrderMessage2 ntext, PrimaryPartsLocation nvarchar(50), PaymentReceiptMessage ntext, PartLoc1 nvarchar(50), GSTTPS nvarchar(50), ReturnFooter ntext,
   PhoneNumOnOrders bit, LaborEstimating bit, ProcessCreditCards bit, QuickBooksExport bit, UpdateInventory bit
 );
 CREATE TABLE Settings2Rh (

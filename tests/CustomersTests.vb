@@ -187,6 +187,14 @@ Public Class CustomersTests
                                                                       s.btnClose.PerformClick()
                                                                   End Sub)
                             m.btnSendEmail.PerformClick()
+                            ' A malformed address is not sent, and the user is told why.
+                            m.txtEmail.Text = "ada.example.com"
+                            WhenShown(Of frmToolsSendSingleEmail)(Sub(s)
+                                                                      s.txtSubject.Text = "Bad address"
+                                                                      s.btnSendEmail.PerformClick()
+                                                                      s.btnClose.PerformClick()
+                                                                  End Sub)
+                            m.btnSendEmail.PerformClick()
                             m.btnSaveAndClose.PerformClick()
                         End Sub)
                     f.btnAdd.PerformClick()
@@ -199,7 +207,9 @@ Public Class CustomersTests
             End While
             Dim output As String = TextOf(printed)
             Assert.Equal("ada@example.com", address)
-            Assert.Equal(New String() {"Invalid Company Email Address." & vbCrLf & "Click Tools/Settings to change."}, Messages.ToArray())
+            Assert.Equal(2, Messages.Count)
+            Assert.Equal("Invalid Company Email Address." & vbCrLf & "Click Tools/Settings to change.", Messages(0))
+            Assert.StartsWith("frmToolsSendSingleEmail: btnSendEmail_Click: ", Messages(1))
             Assert.Contains("Subject: Your Mustang is ready", output)
             Assert.Contains("To: ada@example.com", output)
             Assert.Contains("From: shop@example.com", output)

@@ -146,6 +146,7 @@ Public Class OrdersTests
     Public Sub NotesAreRefusedWhenEmptyAndSavedAndReadBack()
         StartWithCustomers()
         Dim readBack As String = ""
+        Dim openAfterFailure As Boolean
         WhenShown(Of frmOrdersMain)(
             Sub(m)
                 WhenShown(Of frmOrdersFindCustomer)(Sub(f) PickCustomer(f, "Ada"))
@@ -154,7 +155,13 @@ Public Class OrdersTests
                         WhenShown(Of frmOrdersNotes)(
                             Sub(n)
                                 n.btnSaveAndClose.PerformClick()
+                                ' An update that fails shows its error and leaves the dialog open
+                                ' with the notes, to save again.
+                                Exec("alter table OrdersMainRh rename to OrdersAway")
                                 n.txtNotes.Text = "Customer waits"
+                                n.btnSaveAndClose.PerformClick()
+                                Exec("alter table OrdersAway rename to OrdersMainRh")
+                                openAfterFailure = n.Visible AndAlso n.txtNotes.Text = "Customer waits"
                                 n.btnSaveAndClose.PerformClick()
                             End Sub)
                         o.btnNotes.PerformClick()
@@ -170,7 +177,10 @@ Public Class OrdersTests
                 m.Close()
             End Sub)
         Run(Sub() Main().btnInvoices.PerformClick())
-        Assert.Equal(New String() {"No notes entered."}, Messages.ToArray())
+        Assert.True(openAfterFailure)
+        Assert.Equal(2, Messages.Count)
+        Assert.Equal("No notes entered.", Messages(0))
+        Assert.StartsWith("frmOrdersNotes: WriteData: ", Messages(1))
         Assert.Equal("Customer waits", readBack)
         Assert.Equal(New Object() {"301|Customer waits"}, Query("select OrderNumber || '|' || Notes from OrdersMainRh").ToArray())
     End Sub
@@ -221,6 +231,8 @@ Public Class OrdersTests
         Assert.Equal(2, second.Length)
         Assert.All(second, Sub(r) Assert.StartsWith("302||Bob Builder|1972 Volvo P1800|", r))
         Assert.Empty(Messages)
+        ' Numbering the orders and rebuilding the printout's table have closed their connections.
+        Assert.Equal(0, OpenDatabaseFiles())
     End Sub
 
     <Fact>

@@ -98,6 +98,8 @@ Public Class SettingsTests
             End Sub)
         Run(Sub() My.MyProject.Forms.frmMain.btnSettings.PerformClick())
         Execute("insert into OrdersMainRh (OrderType, OrderNumber, CustomerID, CustomerName) values ('Work Order', 301, 0, 'Pat Lee')")
+        ' A part without a price prints with 0, and the parts after it still print.
+        Execute("insert into OrdersItemsRh (OrderID, ItemType, ItemCode, ItemName, Loc1PartQty) values (" & Query("select ID from OrdersMainRh")(0) & ", 'Parts', 'TR1', 'Trim ring', 1)")
         Execute("insert into OrdersItemsRh (OrderID, ItemType, ItemCode, ItemName, Loc1PartQty, SinglePrice, TotalPrice) values (" & Query("select ID from OrdersMainRh")(0) & ", 'Parts', 'HC1', 'Hubcap', 2, 10, 20)")
         Dim rows As Object()() = Nothing
         WhenShown(Of frmOrdersMain)(
@@ -105,14 +107,52 @@ Public Class SettingsTests
                 f.DataGridView1.CurrentCell = f.DataGridView1.Item(1, 0)
                 f.GetType().GetMethod("DataGridView1_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DataGridView1, New DataGridViewCellEventArgs(1, 0)})
                 WhenShown(Of frmRptWorkOrder)(Sub(r)
-                                                  rows = r.CalvaTorDataSet.rptRepairOrderAll.Rows.Cast(Of DataRow)().Select(Function(x) New Object() {x("ItemName"), x("Footer"), x("BusinessName"), x("BusinessStreet")}).ToArray()
+                                                  rows = r.CalvaTorDataSet.rptRepairOrderAll.Rows.Cast(Of DataRow)().Select(Function(x) New Object() {x("ItemName"), x("TotalPrice"), x("Footer"), x("BusinessName"), x("BusinessStreet")}).ToArray()
                                                   r.btnClose.PerformClick()
                                               End Sub)
                 f.btnPrint.PerformClick()
                 f.btnClose.PerformClick()
             End Sub)
         Run(Sub() My.MyProject.Forms.frmMain.btnInvoices.PerformClick())
-        Assert.Equal(New Object()() {New Object() {"Hubcap", "Thank you for your business", "Bayside Restorations", "12 Harbour Rd"}}, rows)
+        Assert.Equal(New Object()() {New Object() {"Trim ring", 0D, "Thank you for your business", "Bayside Restorations", "12 Harbour Rd"},
+                                     New Object() {"Hubcap", 20D, "Thank you for your business", "Bayside Restorations", "12 Harbour Rd"}}, rows)
+    End Sub
+
+    <Fact>
+    Public Sub EachFooterTypeShowsWhatItSavedWhenOpenedAgain()
+        StartProgram()
+        Dim shown As New List(Of String)
+        For Each footerType As String In {"estimate", "repair order 2", "invoice", "pay receipt", "return"}
+            Run(Sub()
+                    My.MyProject.Forms.frmSettingsMain.strFooterType = footerType
+                    WhenShown(Of frmSettingsFooters)(Sub(g)
+                                                         g.txtFooter.Text = "Footer for " & footerType
+                                                         g.btnSaveAndClose.PerformClick()
+                                                     End Sub)
+                    My.MyProject.Forms.frmSettingsFooters.ShowDialog()
+                    WhenShown(Of frmSettingsFooters)(Sub(g)
+                                                         shown.Add(g.txtFooter.Text)
+                                                         g.btnClose.PerformClick()
+                                                     End Sub)
+                    My.MyProject.Forms.frmSettingsFooters.ShowDialog()
+                End Sub)
+        Next
+        Assert.Equal(New String() {"Footer for estimate", "Footer for repair order 2", "Footer for invoice", "Footer for pay receipt", "Footer for return"}, shown.ToArray())
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub SettingHelpersWriteTheirValueAndCloseTheirConnection()
+        StartProgram()
+        Execute("insert into CustomersVehicles (YearMakeModel, AppID) values ('1967 Ford Mustang', 'kq')")
+        Run(Sub()
+                WriteTextSetting("SettingsMain", "BusinessName", "Bayside Restorations")
+                WriteBooleanSetting("SettingsMain", "AdminLoggedIn", False)
+                RemoveAppID("CustomersVehicles", CInt(Query("select ID from CustomersVehicles")(0)))
+            End Sub)
+        Assert.Equal(New Object() {"Bayside Restorations"}, Query("select BusinessName from SettingsMain").ToArray())
+        Assert.Equal(New Object() {"q"}, Query("select AppID from CustomersVehicles").ToArray())
+        Assert.Equal(0, OpenDatabaseFiles())
     End Sub
 
     <Fact>

@@ -27,6 +27,8 @@ Public Class StartTests
         Assert.Empty(Messages)
         ' The started program has logged this session in: one LiveLogins row for its login and machine.
         Assert.Equal(New Object() {"qerFwoL|" & Environment.MachineName}, Query("select LoginID || '|' || MachineName from LiveLogins").ToArray())
+        ' The first-start settings, the login and its ping have closed their connections.
+        Assert.Equal(0, OpenDatabaseFiles())
     End Sub
 
     <Fact>
@@ -34,6 +36,7 @@ Public Class StartTests
         StartProgram()
         Dim listed, added, afterRefusal, afterDelete As Integer
         Dim deletedModel As String = ""
+        Dim kept As String = ""
         WhenShown(Of frmToolsVehicleMakesAndModels)(
             Sub(f)
                 listed = Rows(f.DataGridView1)
@@ -43,10 +46,17 @@ Public Class StartTests
                 f.txtMake.Text = "" : f.txtModel.Text = "Model A"
                 f.btnAdd.PerformClick()
                 afterRefusal = Rows(f.DataGridView1)
-                ' Clicking a row's cell keeps its ID; Delete then removes that row after Yes.
-                f.DataGridView1.CurrentCell = f.DataGridView1.Item(1, 0)
-                deletedModel = CStr(f.DataGridView1.Item(2, 0).Value)
-                f.GetType().GetMethod("DataGridView1_CellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DataGridView1, New DataGridViewCellEventArgs(1, 0)})
+                ' An insert that fails shows its error, not "Vehicle Added.", and keeps what was typed.
+                Execute("alter table VehicleMakesModelsRh rename to MakesAway")
+                f.txtMake.Text = "Tucker" : f.txtModel.Text = "48"
+                f.btnAdd.PerformClick()
+                Execute("alter table MakesAway rename to VehicleMakesModelsRh")
+                kept = f.txtMake.Text & " " & f.txtModel.Text
+                ' A click on the first row's text, then on the blank space of the second row's cell,
+                ' picks the second row; Delete then removes that row after Yes.
+                ClickCell(f.DataGridView1, 0, onText:=True)
+                ClickCell(f.DataGridView1, 1, onText:=False)
+                deletedModel = CStr(f.DataGridView1.Item(2, 1).Value)
                 f.btnDelete.PerformClick()
                 afterDelete = Rows(f.DataGridView1)
                 f.Close()
@@ -56,14 +66,42 @@ Public Class StartTests
         Assert.Equal(263, added)
         Assert.Equal(1, Query("select count(*) from VehicleMakesModelsRh where Make='Packard' and Model='Clipper'")(0))
         Assert.Equal(263, afterRefusal)
-        Assert.Equal(New String() {"Vehicle Added.", "Invalid Vehicle Make.", "Delete this item?" & vbNewLine}, Messages.ToArray())
+        Assert.Equal("Tucker 48", kept)
+        Assert.Equal(4, Messages.Count)
+        Assert.Equal(New String() {"Vehicle Added.", "Invalid Vehicle Make."}, Messages.Take(2).ToArray())
+        Assert.StartsWith("frmToolsVehicleMakesAndModels: WriteData: ", Messages(2))
+        Assert.Equal("Delete this item?" & vbNewLine, Messages(3))
         Assert.Equal(262, afterDelete)
-        Assert.Equal(0L, Query("select count(*) from VehicleMakesModelsRh where Make='Acura' and Model='" & deletedModel & "'")(0))
+        Assert.Equal(New Object() {"2.5TL"}, Query("select Model from VehicleMakesModelsRh where Make='Acura' and Model in ('2.5TL', '" & deletedModel & "')").ToArray())
+        ' Each add and delete has closed its connection.
+        Assert.Equal(0, OpenDatabaseFiles())
     End Sub
 
     Private Shared Function Rows(ByVal grid As DataGridView) As Integer
         Return CType(grid.DataSource, DataTable).Rows.Count
     End Function
+
+    ''' <summary>
+    ''' A mouse click on the row's Make cell, on its text or on the blank space to the text's right,
+    ''' through the grid's own mouse handling.
+    ''' </summary>
+    Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal onText As Boolean)
+        Dim cell As Drawing.Rectangle = grid.GetCellDisplayRectangle(1, row, False)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, If(onText, cell.Left + 5, cell.Right - 3), cell.Top + cell.Height \ 2, 0)
+        For Each handler As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {e})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ALogFileThatCannotBeWrittenIsReportedOnce()
+        StartProgram()
+        ' A folder in the log file's place makes every append fail.
+        IO.Directory.CreateDirectory("CalvaTorLog.log")
+        Run(Sub() WriteLogFileEntry("test"))
+        Assert.Equal(1, Messages.Count)
+        Assert.StartsWith("WriteLogFileEntry: ", Messages(0))
+    End Sub
 
     <Fact>
     Public Sub HelpAboutOpensTheAboutBox()

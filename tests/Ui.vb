@@ -1,4 +1,5 @@
 Imports System.Data.SqlServerCe
+Imports System.Diagnostics
 Imports System.IO
 Imports System.Threading
 
@@ -113,6 +114,23 @@ Public Module Ui
     Public Sub ClickMenu(ByVal item As ToolStripMenuItem)
         CType(item.OwnerItem, ToolStripMenuItem).ShowDropDown()
         item.PerformClick()
+    End Sub
+
+    ''' <summary>How many files this process holds open on the program's database, read from /proc.</summary>
+    Public Function OpenDatabaseFiles() As Integer
+        Dim db As String = Path.GetFullPath("C:\CalvaTor\db\CalvaTor.sdf")
+        Dim ls As Process = Process.Start(New ProcessStartInfo("ls", "-l /proc/" & Process.GetCurrentProcess().Id & "/fd") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim listed As String = ls.StandardOutput.ReadToEnd()
+        ls.WaitForExit()
+        Return listed.Split(ControlChars.Lf).Count(Function(l) l.EndsWith("-> " & db))
+    End Function
+
+    ''' <summary>Runs a statement on the program's database.</summary>
+    Public Sub Execute(ByVal sql As String)
+        Using cn As New SqlCeConnection(strPublicConnectionString)
+            cn.Open()
+            Call New SqlCeCommand(sql, cn).ExecuteNonQuery()
+        End Using
     End Sub
 
     ''' <summary>Runs a query on the program's database and returns the first column of each row.</summary>

@@ -226,8 +226,8 @@ Public Class frmOrdersVehiclesQuickAdd
 
     Private Sub AddToVehicleDB()
         strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
+        Dim SQLConCheckVehicle As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
         Try
-            Dim SQLConCheckVehicle As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
             SQLConCheckVehicle.Open()
             Dim strSQLWrite As String
             strSQLWrite = "Insert into VehicleMakesModels" & strPublicAppInitials & " ("
@@ -242,6 +242,7 @@ Public Class frmOrdersVehiclesQuickAdd
             SQLCmdCheckVehicle.ExecuteNonQuery()
             SQLConCheckVehicle.Close()
         Catch ex As Exception
+            SQLConCheckVehicle.Close()
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ") 'report and log error
         End Try
     End Sub

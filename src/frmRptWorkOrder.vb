@@ -565,6 +565,7 @@ Public Class frmRptWorkOrder
     ''' </summary>
     Public Sub CreateTables()
         'Create report tables
+        Dim cn20 As New SqlCeConnection(strPublicConnectionString)
         Try
 
             Dim strSQL As String
@@ -612,7 +613,6 @@ Public Class frmRptWorkOrder
             strSQL = strSQL & "Notes ntext,"
             strSQL = strSQL & "Logo1 nvarchar(255),"
             strSQL = strSQL & "Logo2 nvarchar(255))"
-            Dim cn20 As New SqlCeConnection(strPublicConnectionString)
             Dim cmd20 As New SqlCeCommand(strSQL, cn20)
             cn20.Open()
             cmd20 = New SqlCeCommand(strSQL, cn20)
@@ -620,6 +620,7 @@ Public Class frmRptWorkOrder
             cn20.Close()
 
         Catch ex As Exception
+            cn20.Close()
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
 

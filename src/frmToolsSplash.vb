@@ -296,9 +296,9 @@ Public Class frmToolsSplash
     ''' written.
     ''' </summary>
     Private Sub InitializeSettings()
+        Dim cn As New SqlCeConnection
         Try
             Dim strQuery As String
-            Dim cn As New SqlCeConnection
             Dim cmd As New SqlCeCommand
 
             cn = New SqlCeConnection(strPublicConnectionString)
@@ -344,6 +344,7 @@ Public Class frmToolsSplash
             cmd.ExecuteNonQuery()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString() & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
@@ -355,9 +356,9 @@ Public Class frmToolsSplash
     ''' four document counters start at 300.
     ''' </summary>
     Private Sub InitializeSettingsRh()
+        Dim cn As New SqlCeConnection
         Try
             Dim strQuery As String
-            Dim cn As New SqlCeConnection
             Dim cmd As New SqlCeCommand
 
             cn = New SqlCeConnection(strPublicConnectionString)
@@ -451,6 +452,7 @@ Public Class frmToolsSplash
             cmd.ExecuteNonQuery()
             cn.Close()
         Catch ex As Exception
+            cn.Close()
             strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
             LogError(Me.Name.ToString() & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try

@@ -107,6 +107,7 @@ Public Class frmSettingsMain
             cmd.Parameters.AddWithValue("@SMTPHost", txtSMTPHost.Text)
             cmd.Parameters.AddWithValue("@EmailPassword", txtEmailPassword.Text)
             cmd.ExecuteNonQuery()
+            cn.Close()
 
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")

@@ -45,6 +45,7 @@ Public Class SettingsTests
             Assert.Equal(New Object() {True, True}, checks)
             Assert.Equal("This software is Licensed to: Bayside Restorations", licensed)
             Assert.Empty(Messages)
+            Assert.Equal(0, OpenDatabaseFiles())
         Finally
             My.MySettings.Default.PictureFolder = earlierFolder
             My.MySettings.Default.Save()

@@ -262,13 +262,6 @@ Public Class CustomersTests
         Return folder
     End Function
 
-    Private Shared Sub Execute(ByVal sql As String)
-        Using cn As New SqlCeConnection(strPublicConnectionString)
-            cn.Open()
-            Call New SqlCeCommand(sql, cn).ExecuteNonQuery()
-        End Using
-    End Sub
-
     ''' <summary>
     ''' Starts Debian's aiosmtpd on 127.0.0.1:25, which prints each message it receives, and waits
     ''' until it takes connections.

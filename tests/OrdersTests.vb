@@ -157,10 +157,10 @@ Public Class OrdersTests
                                 n.btnSaveAndClose.PerformClick()
                                 ' An update that fails shows its error and leaves the dialog open
                                 ' with the notes, to save again.
-                                Exec("alter table OrdersMainRh rename to OrdersAway")
+                                Execute("alter table OrdersMainRh rename to OrdersAway")
                                 n.txtNotes.Text = "Customer waits"
                                 n.btnSaveAndClose.PerformClick()
-                                Exec("alter table OrdersAway rename to OrdersMainRh")
+                                Execute("alter table OrdersAway rename to OrdersMainRh")
                                 openAfterFailure = n.Visible AndAlso n.txtNotes.Text = "Customer waits"
                                 n.btnSaveAndClose.PerformClick()
                             End Sub)
@@ -188,7 +188,7 @@ Public Class OrdersTests
     <Fact>
     Public Sub PrintHoldsOneRowPerItemWithShopCustomerVehicleNotesAndSymptoms()
         StartWithCustomers()
-        Exec("update SettingsMain set BusinessName='Vik Restorations'")
+        Execute("update SettingsMain set BusinessName='Vik Restorations'")
         AddOrder("Ada", "Customer waits")
         Dim rows As String() = Print(0)
         Assert.Equal(New String() {
@@ -277,8 +277,8 @@ Public Class OrdersTests
     Private Shared Sub StartWithCustomers()
         Run(Sub() My.MyProject.Forms.frmOrdersMain.Dispose())
         StartProgram()
-        Exec("insert into CustomersMain (FirstName, LastName, FullName, CompanyName, AppID) values ('Ada', 'Lovelace', 'Ada Lovelace', 'Analytical Engines', 'k'), ('Bob', 'Builder', 'Bob Builder', 'Fix It Ltd', 'k')")
-        Exec("insert into CustomersVehicles (CustomerID, VehicleYear, Make, Model, LicensePlate, Mileage, YearMakeModel, AppID) values (1, '1967', 'Ford', 'Mustang', 'ABC123', '45000', '1967 Ford Mustang', 'k'), (2, '1972', 'Volvo', 'P1800', 'XYZ789', '', '1972 Volvo P1800', 'k')")
+        Execute("insert into CustomersMain (FirstName, LastName, FullName, CompanyName, AppID) values ('Ada', 'Lovelace', 'Ada Lovelace', 'Analytical Engines', 'k'), ('Bob', 'Builder', 'Bob Builder', 'Fix It Ltd', 'k')")
+        Execute("insert into CustomersVehicles (CustomerID, VehicleYear, Make, Model, LicensePlate, Mileage, YearMakeModel, AppID) values (1, '1967', 'Ford', 'Mustang', 'ABC123', '45000', '1967 Ford Mustang', 'k'), (2, '1972', 'Volvo', 'P1800', 'XYZ789', '', '1972 Volvo P1800', 'k')")
     End Sub
 
     ''' <summary>Work Orders > Add for the customer found by the text, saved with FillOrder's data.</summary>
@@ -365,12 +365,5 @@ Public Class OrdersTests
 
     Private Shared Sub InvokeHandler(ByVal f As Form, ByVal handler As String, ByVal sender As Object, ByVal e As EventArgs)
         f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {sender, e})
-    End Sub
-
-    Private Shared Sub Exec(ByVal sql As String)
-        Using cn As New SqlCeConnection(strPublicConnectionString)
-            cn.Open()
-            Call New SqlCeCommand(sql, cn).ExecuteNonQuery()
-        End Using
     End Sub
 End Class

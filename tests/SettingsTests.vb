@@ -173,11 +173,4 @@ Public Class SettingsTests
         Assert.Equal(New Object() {""}, Query("select BusinessName from SettingsMain").ToArray())
         Assert.Equal(New Object() {"Repair Order Footer"}, Query("select RepairOrderFooter from SettingsRh").ToArray())
     End Sub
-
-    Private Shared Sub Execute(ByVal sql As String)
-        Using cn As New SqlCeConnection(strPublicConnectionString)
-            cn.Open()
-            Call New SqlCeCommand(sql, cn).ExecuteNonQuery()
-        End Using
-    End Sub
 End Class

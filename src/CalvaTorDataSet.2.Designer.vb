@@ -394,7 +394,7 @@ Partial Public Class CalvaTorDataSet
         
         Private columnID As Global.System.Data.DataColumn
         
-        Private columnDatePrnumbered As Global.System.Data.DataColumn
+        Private columnDatePrinted As Global.System.Data.DataColumn
         
         Private columnBusinessName As Global.System.Data.DataColumn
         
@@ -508,9 +508,9 @@ Partial Public Class CalvaTorDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property DatePrnumberedColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property DatePrintedColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnDatePrnumbered
+                Return Me.columnDatePrinted
             End Get
         End Property
         

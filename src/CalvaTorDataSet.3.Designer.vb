@@ -212,7 +212,7 @@ Partial Public Class CalvaTorDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddrptRepairOrderAllRow( _
-                    ByVal DatePrnumbered As Date,  _
+                    ByVal DatePrinted As Date,  _
                     ByVal BusinessName As String,  _
                     ByVal BusinessStreet As String,  _
                     ByVal BusinessCityStatePostalCode As String,  _
@@ -250,7 +250,7 @@ Partial Public Class CalvaTorDataSet
                     ByVal Logo1 As String,  _
                     ByVal Logo2 As String) As rptRepairOrderAllRow
             Dim rowrptRepairOrderAllRow As rptRepairOrderAllRow = CType(Me.NewRow,rptRepairOrderAllRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, DatePrnumbered, BusinessName, BusinessStreet, BusinessCityStatePostalCode, BusinessPhoneFax, BusinessEmailAddress, BusinessWebsite, CustomerName, CustomerStreet, CustomerCityStatePostalCode, CustomerEmail, YearMakeModel, VIN, License, Mileage, TTLLabor, TTLParts, TTLSublets, TTLFuelOil, TTLMiscItems, TTLTax1, TTLTax2, TTLTTL, Symptoms, PaidText, Tax1Name, Tax2Name, Footer, OrderNumber, Qty, ItemCode, ItemName, SinglePrice, TotalPrice, Notes, Logo1, Logo2}
+            Dim columnValuesArray() As Object = New Object() {Nothing, DatePrinted, BusinessName, BusinessStreet, BusinessCityStatePostalCode, BusinessPhoneFax, BusinessEmailAddress, BusinessWebsite, CustomerName, CustomerStreet, CustomerCityStatePostalCode, CustomerEmail, YearMakeModel, VIN, License, Mileage, TTLLabor, TTLParts, TTLSublets, TTLFuelOil, TTLMiscItems, TTLTax1, TTLTax2, TTLTTL, Symptoms, PaidText, Tax1Name, Tax2Name, Footer, OrderNumber, Qty, ItemCode, ItemName, SinglePrice, TotalPrice, Notes, Logo1, Logo2}
             rowrptRepairOrderAllRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowrptRepairOrderAllRow)
             Return rowrptRepairOrderAllRow
@@ -276,7 +276,7 @@ Partial Public Class CalvaTorDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitVars()
             Me.columnID = MyBase.Columns("ID")
-            Me.columnDatePrnumbered = MyBase.Columns("DatePrnumbered")
+            Me.columnDatePrinted = MyBase.Columns("DatePrinted")
             Me.columnBusinessName = MyBase.Columns("BusinessName")
             Me.columnBusinessStreet = MyBase.Columns("BusinessStreet")
             Me.columnBusinessCityStatePostalCode = MyBase.Columns("BusinessCityStatePostalCode")
@@ -319,8 +319,8 @@ Partial Public Class CalvaTorDataSet
         Private Sub InitClass()
             Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
-            Me.columnDatePrnumbered = New Global.System.Data.DataColumn("DatePrnumbered", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDatePrnumbered)
+            Me.columnDatePrinted = New Global.System.Data.DataColumn("DatePrinted", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDatePrinted)
             Me.columnBusinessName = New Global.System.Data.DataColumn("BusinessName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBusinessName)
             Me.columnBusinessStreet = New Global.System.Data.DataColumn("BusinessStreet", GetType(String), Nothing, Global.System.Data.MappingType.Element)

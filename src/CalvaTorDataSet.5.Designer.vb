@@ -584,16 +584,16 @@ Partial Public Class CalvaTorDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property DatePrnumbered() As Date
+        Public Property DatePrinted() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tablerptRepairOrderAll.DatePrnumberedColumn),Date)
+                    Return CType(Me(Me.tablerptRepairOrderAll.DatePrintedColumn),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DatePrnumbered' in table 'rptRepairOrderAll' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DatePrinted' in table 'rptRepairOrderAll' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tablerptRepairOrderAll.DatePrnumberedColumn) = value
+                Me(Me.tablerptRepairOrderAll.DatePrintedColumn) = value
             End Set
         End Property
         

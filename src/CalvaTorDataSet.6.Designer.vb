@@ -457,13 +457,13 @@ Partial Public Class CalvaTorDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function IsDatePrnumberedNull() As Boolean
-            Return Me.IsNull(Me.tablerptRepairOrderAll.DatePrnumberedColumn)
+        Public Function IsDatePrintedNull() As Boolean
+            Return Me.IsNull(Me.tablerptRepairOrderAll.DatePrintedColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub SetDatePrnumberedNull()
-            Me(Me.tablerptRepairOrderAll.DatePrnumberedColumn) = Global.System.Convert.DBNull
+        Public Sub SetDatePrintedNull()
+            Me(Me.tablerptRepairOrderAll.DatePrintedColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -573,7 +573,7 @@ Public Class frmRptWorkOrder
             strSQL = "CREATE TABLE rptRepairOrderAll ("
             ' The identity column numbers rows in the order WriteReportInfo inserts them.
             strSQL = strSQL & "ID INTEGER IDENTITY(1,1) NOT NULL, "
-            strSQL = strSQL & "DatePrnumbered datetime,"
+            strSQL = strSQL & "DatePrinted datetime,"
             ' Text values longer than a column's nvarchar length make the whole insert fail, and
             ' that item row is then missing from the printout. Most columns here allow 50
             ' characters, and the tax names allow 15.

@@ -125,7 +125,7 @@ Namespace CalvaTorDataSetTableAdapters
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "rptRepairOrderAll"
             tableMapping.ColumnMappings.Add("ID", "ID")
-            tableMapping.ColumnMappings.Add("DatePrnumbered", "DatePrnumbered")
+            tableMapping.ColumnMappings.Add("DatePrinted", "DatePrinted")
             tableMapping.ColumnMappings.Add("BusinessName", "BusinessName")
             tableMapping.ColumnMappings.Add("BusinessStreet", "BusinessStreet")
             tableMapping.ColumnMappings.Add("BusinessCityStatePostalCode", "BusinessCityStatePostalCode")
@@ -165,7 +165,7 @@ Namespace CalvaTorDataSetTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [rptRepairOrderAll] ([DatePrnumbered], [BusinessName], [BusinessStree"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [rptRepairOrderAll] ([DatePrinted], [BusinessName], [BusinessStree"& _ 
                 "t], [BusinessCityStatePostalCode], [BusinessPhoneFax], [BusinessEmailAddress], [B"& _ 
                 "usinessWebsite], [CustomerName], [CustomerStreet], [CustomerCityStatePostalCode]"& _ 
                 ", [CustomerEmail], [YearMakeModel], [VIN], [License], [Mileage], [TTLLabor], [TTL"& _ 
@@ -176,7 +176,7 @@ Namespace CalvaTorDataSetTableAdapters
                 "14, @p15, @p16, @p17, @p18, @p19, @p20, @p21, @p22, @p23, @p24, @p25, @p26, @p27,"& _ 
                 " @p28, @p29, @p30, @p31, @p32, @p33, @p34, @p35, @p36, @p37)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@p1", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "DatePrnumbered", Global.System.Data.DataRowVersion.Current, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@p1", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "DatePrinted", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@p2", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "BusinessName", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@p3", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "BusinessStreet", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@p4", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "BusinessCityStatePostalCode", Global.System.Data.DataRowVersion.Current, Nothing))
@@ -226,7 +226,7 @@ Namespace CalvaTorDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlServerCe.SqlCeCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT [ID], [DatePrnumbered], [BusinessName], [BusinessStreet], [BusinessCityStat"& _ 
+            Me._commandCollection(0).CommandText = "SELECT [ID], [DatePrinted], [BusinessName], [BusinessStreet], [BusinessCityStat"& _ 
                 "ePostalCode], [BusinessPhoneFax], [BusinessEmailAddress], [BusinessWebsite], [Cu"& _ 
                 "stomerName], [CustomerStreet], [CustomerCityStatePostalCode], [CustomerEmail], ["& _ 
                 "YearMakeModel], [VIN], [License], [Mileage], [TTLLabor], [TTLParts], [TTLSublets"& _ 

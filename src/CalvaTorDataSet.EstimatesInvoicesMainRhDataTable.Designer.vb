@@ -1,9 +1,516 @@
 Partial Public Class CalvaTorDataSet
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class EstimatesInvoicesMainRhDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
+        
+        Private columnID As Global.System.Data.DataColumn
+        
+        Private columnOrderID As Global.System.Data.DataColumn
+        
+        Private columnOrderType As Global.System.Data.DataColumn
+        
+        Private columnOrderNumber As Global.System.Data.DataColumn
+        
+        Private columnPrintDate As Global.System.Data.DataColumn
+        
+        Private columnBusinessName As Global.System.Data.DataColumn
+        
+        Private columnBusinessStreet As Global.System.Data.DataColumn
+        
+        Private columnBusinessCityStatePostalCode As Global.System.Data.DataColumn
+        
+        Private columnBusinessPhoneFax As Global.System.Data.DataColumn
+        
+        Private columnBusinessEmailAddress As Global.System.Data.DataColumn
+        
+        Private columnBusinessWebsite As Global.System.Data.DataColumn
+        
+        Private columnCustomerID As Global.System.Data.DataColumn
+        
+        Private columnCustomerName As Global.System.Data.DataColumn
+        
+        Private columnCustomerStreet As Global.System.Data.DataColumn
+        
+        Private columnCustomerCityStatePostalCode As Global.System.Data.DataColumn
+        
+        Private columnCustomerEmail As Global.System.Data.DataColumn
+        
+        Private columnVehicleID As Global.System.Data.DataColumn
+        
+        Private columnYearMakeModel As Global.System.Data.DataColumn
+        
+        Private columnVIN As Global.System.Data.DataColumn
+        
+        Private columnLicense As Global.System.Data.DataColumn
+        
+        Private columnMileage As Global.System.Data.DataColumn
+        
+        Private columnTTLLabor As Global.System.Data.DataColumn
+        
+        Private columnTTLParts As Global.System.Data.DataColumn
+        
+        Private columnTTLSublets As Global.System.Data.DataColumn
+        
+        Private columnTTLFuelOil As Global.System.Data.DataColumn
+        
+        Private columnTTLMisc As Global.System.Data.DataColumn
+        
+        Private columnTTLSale As Global.System.Data.DataColumn
+        
+        Private columnTTLTax1 As Global.System.Data.DataColumn
+        
+        Private columnTTLTax2 As Global.System.Data.DataColumn
+        
+        Private columnTTLTotal As Global.System.Data.DataColumn
+        
+        Private columnFooter As Global.System.Data.DataColumn
+        
+        Private columnTax1Name As Global.System.Data.DataColumn
+        
+        Private columnTax2Name As Global.System.Data.DataColumn
+        
+        Private columnPaidText As Global.System.Data.DataColumn
+        
+        Private columnPrintNotes As Global.System.Data.DataColumn
+        
+        Private columnAppID As Global.System.Data.DataColumn
+        
+        Private columnEstimatesInvoicesID As Global.System.Data.DataColumn
+        
+        Private columnInvoiceID As Global.System.Data.DataColumn
+        
+        Private columnItemType As Global.System.Data.DataColumn
+        
+        Private columnItemCode As Global.System.Data.DataColumn
+        
+        Private columnItemName As Global.System.Data.DataColumn
+        
+        Private columnQty As Global.System.Data.DataColumn
+        
+        Private columnLaborHours As Global.System.Data.DataColumn
+        
+        Private columnSinglePrice As Global.System.Data.DataColumn
+        
+        Private columnTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnTax1 As Global.System.Data.DataColumn
+        
+        Private columnTax2 As Global.System.Data.DataColumn
+        
+        Private columnComments As Global.System.Data.DataColumn
+        
+        Private columnPartCondition As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "EstimatesInvoicesMainRh"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OrderIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOrderID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OrderTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOrderType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OrderNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOrderNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PrintDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrintDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BusinessNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBusinessName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BusinessStreetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBusinessStreet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BusinessCityStatePostalCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBusinessCityStatePostalCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BusinessPhoneFaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBusinessPhoneFax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BusinessEmailAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBusinessEmailAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BusinessWebsiteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBusinessWebsite
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomerIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomerID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomerNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomerName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomerStreetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomerStreet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomerCityStatePostalCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomerCityStatePostalCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomerEmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomerEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VehicleIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVehicleID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property YearMakeModelColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnYearMakeModel
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LicenseColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLicense
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MileageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMileage
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TTLLaborColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTTLLabor
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TTLPartsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTTLParts
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TTLSubletsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTTLSublets
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TTLFuelOilColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTTLFuelOil
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TTLMiscColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTTLMisc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TTLSaleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTTLSale
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TTLTax1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTTLTax1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TTLTax2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTTLTax2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TTLTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTTLTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FooterColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFooter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Tax1NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTax1Name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Tax2NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTax2Name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PaidTextColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPaidText
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PrintNotesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrintNotes
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AppIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAppID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EstimatesInvoicesIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEstimatesInvoicesID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property InvoiceIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInvoiceID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ItemTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ItemCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ItemNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QtyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LaborHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLaborHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SinglePriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSinglePrice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TotalPriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotalPrice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Tax1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTax1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Tax2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTax2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CommentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PartConditionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPartCondition
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As EstimatesInvoicesMainRhRow
+            Get
+                Return CType(Me.Rows(index),EstimatesInvoicesMainRhRow)
+            End Get
+        End Property
+        
+        Public Event EstimatesInvoicesMainRhRowChanging As EstimatesInvoicesMainRhRowChangeEventHandler
+        
+        Public Event EstimatesInvoicesMainRhRowChanged As EstimatesInvoicesMainRhRowChangeEventHandler
+        
+        Public Event EstimatesInvoicesMainRhRowDeleting As EstimatesInvoicesMainRhRowChangeEventHandler
+        
+        Public Event EstimatesInvoicesMainRhRowDeleted As EstimatesInvoicesMainRhRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddEstimatesInvoicesMainRhRow(ByVal row As EstimatesInvoicesMainRhRow)
+            Me.Rows.Add(row)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddEstimatesInvoicesMainRhRow( _
@@ -380,218 +887,6 @@ Partial Public Class CalvaTorDataSet
             xs.Add(dsSchema)
             Return type
         End Function
-    End Class
-    
-    '''<summary>
-    '''Represents the strongly named DataTable class.
-    '''</summary>
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Partial Public Class rptRepairOrderAllDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
-        
-        Private columnID As Global.System.Data.DataColumn
-        
-        Private columnDatePrinted As Global.System.Data.DataColumn
-        
-        Private columnBusinessName As Global.System.Data.DataColumn
-        
-        Private columnBusinessStreet As Global.System.Data.DataColumn
-        
-        Private columnBusinessCityStatePostalCode As Global.System.Data.DataColumn
-        
-        Private columnBusinessPhoneFax As Global.System.Data.DataColumn
-        
-        Private columnBusinessEmailAddress As Global.System.Data.DataColumn
-        
-        Private columnBusinessWebsite As Global.System.Data.DataColumn
-        
-        Private columnCustomerName As Global.System.Data.DataColumn
-        
-        Private columnCustomerStreet As Global.System.Data.DataColumn
-        
-        Private columnCustomerCityStatePostalCode As Global.System.Data.DataColumn
-        
-        Private columnCustomerEmail As Global.System.Data.DataColumn
-        
-        Private columnYearMakeModel As Global.System.Data.DataColumn
-        
-        Private columnVIN As Global.System.Data.DataColumn
-        
-        Private columnLicense As Global.System.Data.DataColumn
-        
-        Private columnMileage As Global.System.Data.DataColumn
-        
-        Private columnTTLLabor As Global.System.Data.DataColumn
-        
-        Private columnTTLParts As Global.System.Data.DataColumn
-        
-        Private columnTTLSublets As Global.System.Data.DataColumn
-        
-        Private columnTTLFuelOil As Global.System.Data.DataColumn
-        
-        Private columnTTLMiscItems As Global.System.Data.DataColumn
-        
-        Private columnTTLTax1 As Global.System.Data.DataColumn
-        
-        Private columnTTLTax2 As Global.System.Data.DataColumn
-        
-        Private columnTTLTTL As Global.System.Data.DataColumn
-        
-        Private columnSymptoms As Global.System.Data.DataColumn
-        
-        Private columnPaidText As Global.System.Data.DataColumn
-        
-        Private columnTax1Name As Global.System.Data.DataColumn
-        
-        Private columnTax2Name As Global.System.Data.DataColumn
-        
-        Private columnFooter As Global.System.Data.DataColumn
-        
-        Private columnOrderNumber As Global.System.Data.DataColumn
-        
-        Private columnQty As Global.System.Data.DataColumn
-        
-        Private columnItemCode As Global.System.Data.DataColumn
-        
-        Private columnItemName As Global.System.Data.DataColumn
-        
-        Private columnSinglePrice As Global.System.Data.DataColumn
-        
-        Private columnTotalPrice As Global.System.Data.DataColumn
-        
-        Private columnNotes As Global.System.Data.DataColumn
-        
-        Private columnLogo1 As Global.System.Data.DataColumn
-        
-        Private columnLogo2 As Global.System.Data.DataColumn
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "rptRepairOrderAll"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property DatePrintedColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDatePrinted
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property BusinessNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBusinessName
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property BusinessStreetColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBusinessStreet
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property BusinessCityStatePostalCodeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBusinessCityStatePostalCode
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property BusinessPhoneFaxColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBusinessPhoneFax
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property BusinessEmailAddressColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBusinessEmailAddress
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property BusinessWebsiteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBusinessWebsite
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property CustomerNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCustomerName
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property CustomerStreetColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCustomerStreet
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property CustomerCityStatePostalCodeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCustomerCityStatePostalCode
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property CustomerEmailColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCustomerEmail
-            End Get
-        End Property
-        
-        Public Event rptRepairOrderAllRowChanging As rptRepairOrderAllRowChangeEventHandler
-        
-        Public Event rptRepairOrderAllRowChanged As rptRepairOrderAllRowChangeEventHandler
-        
-        Public Event rptRepairOrderAllRowDeleting As rptRepairOrderAllRowChangeEventHandler
-        
-        Public Event rptRepairOrderAllRowDeleted As rptRepairOrderAllRowChangeEventHandler
-        
     End Class
     
 End Class

@@ -4,9 +4,215 @@ Option Explicit On
 Partial Public Class CalvaTorDataSet
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class rptRepairOrderAllDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
+        
+        Private columnID As Global.System.Data.DataColumn
+        
+        Private columnDatePrinted As Global.System.Data.DataColumn
+        
+        Private columnBusinessName As Global.System.Data.DataColumn
+        
+        Private columnBusinessStreet As Global.System.Data.DataColumn
+        
+        Private columnBusinessCityStatePostalCode As Global.System.Data.DataColumn
+        
+        Private columnBusinessPhoneFax As Global.System.Data.DataColumn
+        
+        Private columnBusinessEmailAddress As Global.System.Data.DataColumn
+        
+        Private columnBusinessWebsite As Global.System.Data.DataColumn
+        
+        Private columnCustomerName As Global.System.Data.DataColumn
+        
+        Private columnCustomerStreet As Global.System.Data.DataColumn
+        
+        Private columnCustomerCityStatePostalCode As Global.System.Data.DataColumn
+        
+        Private columnCustomerEmail As Global.System.Data.DataColumn
+        
+        Private columnYearMakeModel As Global.System.Data.DataColumn
+        
+        Private columnVIN As Global.System.Data.DataColumn
+        
+        Private columnLicense As Global.System.Data.DataColumn
+        
+        Private columnMileage As Global.System.Data.DataColumn
+        
+        Private columnTTLLabor As Global.System.Data.DataColumn
+        
+        Private columnTTLParts As Global.System.Data.DataColumn
+        
+        Private columnTTLSublets As Global.System.Data.DataColumn
+        
+        Private columnTTLFuelOil As Global.System.Data.DataColumn
+        
+        Private columnTTLMiscItems As Global.System.Data.DataColumn
+        
+        Private columnTTLTax1 As Global.System.Data.DataColumn
+        
+        Private columnTTLTax2 As Global.System.Data.DataColumn
+        
+        Private columnTTLTTL As Global.System.Data.DataColumn
+        
+        Private columnSymptoms As Global.System.Data.DataColumn
+        
+        Private columnPaidText As Global.System.Data.DataColumn
+        
+        Private columnTax1Name As Global.System.Data.DataColumn
+        
+        Private columnTax2Name As Global.System.Data.DataColumn
+        
+        Private columnFooter As Global.System.Data.DataColumn
+        
+        Private columnOrderNumber As Global.System.Data.DataColumn
+        
+        Private columnQty As Global.System.Data.DataColumn
+        
+        Private columnItemCode As Global.System.Data.DataColumn
+        
+        Private columnItemName As Global.System.Data.DataColumn
+        
+        Private columnSinglePrice As Global.System.Data.DataColumn
+        
+        Private columnTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnNotes As Global.System.Data.DataColumn
+        
+        Private columnLogo1 As Global.System.Data.DataColumn
+        
+        Private columnLogo2 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "rptRepairOrderAll"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DatePrintedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDatePrinted
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BusinessNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBusinessName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BusinessStreetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBusinessStreet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BusinessCityStatePostalCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBusinessCityStatePostalCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BusinessPhoneFaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBusinessPhoneFax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BusinessEmailAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBusinessEmailAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BusinessWebsiteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBusinessWebsite
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomerNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomerName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomerStreetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomerStreet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomerCityStatePostalCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomerCityStatePostalCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomerEmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomerEmail
+            End Get
+        End Property
+        
+        Public Event rptRepairOrderAllRowChanging As rptRepairOrderAllRowChangeEventHandler
+        
+        Public Event rptRepairOrderAllRowChanged As rptRepairOrderAllRowChangeEventHandler
+        
+        Public Event rptRepairOrderAllRowDeleting As rptRepairOrderAllRowChangeEventHandler
+        
+        Public Event rptRepairOrderAllRowDeleted As rptRepairOrderAllRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property YearMakeModelColumn() As Global.System.Data.DataColumn
@@ -532,61 +738,6 @@ Partial Public Class CalvaTorDataSet
             xs.Add(dsSchema)
             Return type
         End Function
-    End Class
-    
-    '''<summary>
-    '''Represents strongly named DataRow class.
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Partial Public Class EstimatesInvoicesMainRhRow
-        Inherits Global.System.Data.DataRow
-        
-        Private tableEstimatesInvoicesMainRh As EstimatesInvoicesMainRhDataTable
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableEstimatesInvoicesMainRh = CType(Me.Table,EstimatesInvoicesMainRhDataTable)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property ID() As Integer
-            Get
-                Return CType(Me(Me.tableEstimatesInvoicesMainRh.IDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableEstimatesInvoicesMainRh.IDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property OrderID() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableEstimatesInvoicesMainRh.OrderIDColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'OrderID' in table 'EstimatesInvoicesMainRh' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEstimatesInvoicesMainRh.OrderIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property OrderType() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEstimatesInvoicesMainRh.OrderTypeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'OrderType' in table 'EstimatesInvoicesMainRh' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEstimatesInvoicesMainRh.OrderTypeColumn) = value
-            End Set
-        End Property
-        
     End Class
     
 End Class

@@ -26,14 +26,14 @@ Partial Class frmMain
         Me.btnCustomers = New System.Windows.Forms.Button
         Me.btnExit = New System.Windows.Forms.Button
         Me.btnSettings = New System.Windows.Forms.Button
-        Me.btnInvoices = New System.Windows.Forms.Button
+        Me.btnWorkOrders = New System.Windows.Forms.Button
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.VehicleMakesAndModelsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.EULAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ManualToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.timBusinessName = New System.Windows.Forms.Timer(Me.components)
         Me.tim5Minute = New System.Windows.Forms.Timer(Me.components)
@@ -53,7 +53,7 @@ Partial Class frmMain
         Me.Panel1.Controls.Add(Me.btnCustomers)
         Me.Panel1.Controls.Add(Me.btnExit)
         Me.Panel1.Controls.Add(Me.btnSettings)
-        Me.Panel1.Controls.Add(Me.btnInvoices)
+        Me.Panel1.Controls.Add(Me.btnWorkOrders)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel1.Location = New System.Drawing.Point(0, 24)
         Me.Panel1.Name = "Panel1"
@@ -113,18 +113,18 @@ Partial Class frmMain
         Me.btnSettings.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.btnSettings.UseVisualStyleBackColor = True
         '
-        'btnInvoices
+        'btnWorkOrders
         '
-        Me.btnInvoices.FlatAppearance.BorderSize = 0
-        Me.btnInvoices.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btnInvoices.Image = CType(resources.GetObject("btnInvoices.Image"), System.Drawing.Image)
-        Me.btnInvoices.Location = New System.Drawing.Point(6, 3)
-        Me.btnInvoices.Name = "btnInvoices"
-        Me.btnInvoices.Size = New System.Drawing.Size(60, 59)
-        Me.btnInvoices.TabIndex = 0
-        Me.btnInvoices.Text = "Work Orders"
-        Me.btnInvoices.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.btnInvoices.UseVisualStyleBackColor = True
+        Me.btnWorkOrders.FlatAppearance.BorderSize = 0
+        Me.btnWorkOrders.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnWorkOrders.Image = CType(resources.GetObject("btnWorkOrders.Image"), System.Drawing.Image)
+        Me.btnWorkOrders.Location = New System.Drawing.Point(6, 3)
+        Me.btnWorkOrders.Name = "btnWorkOrders"
+        Me.btnWorkOrders.Size = New System.Drawing.Size(60, 59)
+        Me.btnWorkOrders.TabIndex = 0
+        Me.btnWorkOrders.Text = "Work Orders"
+        Me.btnWorkOrders.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.btnWorkOrders.UseVisualStyleBackColor = True
         '
         'MenuStrip1
         '
@@ -163,16 +163,16 @@ Partial Class frmMain
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EULAToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ManualToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
         Me.HelpToolStripMenuItem.Text = "&Help"
         '
-        'EULAToolStripMenuItem
+        'ManualToolStripMenuItem
         '
-        Me.EULAToolStripMenuItem.Name = "EULAToolStripMenuItem"
-        Me.EULAToolStripMenuItem.Size = New System.Drawing.Size(107, 22)
-        Me.EULAToolStripMenuItem.Text = "&Help"
+        Me.ManualToolStripMenuItem.Name = "ManualToolStripMenuItem"
+        Me.ManualToolStripMenuItem.Size = New System.Drawing.Size(107, 22)
+        Me.ManualToolStripMenuItem.Text = "&Help"
         '
         'AboutToolStripMenuItem
         '
@@ -224,7 +224,7 @@ Partial Class frmMain
     Friend WithEvents btnCustomers As System.Windows.Forms.Button
     Friend WithEvents btnExit As System.Windows.Forms.Button
     Friend WithEvents btnSettings As System.Windows.Forms.Button
-    Friend WithEvents btnInvoices As System.Windows.Forms.Button
+    Friend WithEvents btnWorkOrders As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -236,7 +236,7 @@ Partial Class frmMain
     Friend WithEvents tim5Minute As System.Windows.Forms.Timer
     Friend WithEvents timSoftwareExpired As System.Windows.Forms.Timer
     Friend WithEvents tim10Minute As System.Windows.Forms.Timer
-    Friend WithEvents EULAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManualToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents btnBranoVia As System.Windows.Forms.Button
 

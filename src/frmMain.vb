@@ -8,7 +8,7 @@ Public Class frmMain
     Private strSoftwareExpiredMessage As String
     Private strMultiUser As String
     Private intMultiUser As Integer
-    Private int1OMinuteCounter As Integer
+    Private int10MinuteCounter As Integer
     Public strOrderType As String
     Public booFoundCustomer As Boolean
     Public intCustomerID As Integer
@@ -238,7 +238,7 @@ Public Class frmMain
     End Sub
 
 
-    Private Sub btnRalraTec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBranoVia.Click
+    Private Sub btnBranoVia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBranoVia.Click
         DisplayURL("http://www.renrovik.com")
     End Sub
 
@@ -253,13 +253,13 @@ Public Class frmMain
     ''' Both order-type fields are set before the dialog opens. The cursor is restored only after
     ''' the modal form closes.
     ''' </summary>
-    Private Sub btnInvoices_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInvoices.Click
-        btnInvoices.Cursor = Cursors.WaitCursor
+    Private Sub btnWorkOrders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWorkOrders.Click
+        btnWorkOrders.Cursor = Cursors.WaitCursor
 
         strOrderType = "Work Order"
         strPublicOrderType = "Work Order"
         frmOrdersMain.ShowDialog()
-        btnInvoices.Cursor = Cursors.Default
+        btnWorkOrders.Cursor = Cursors.Default
     End Sub
 
     Private Sub btnCustomers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCustomers.Click
@@ -885,7 +885,7 @@ Public Class frmMain
         End If
     End Sub
 
-    Private Sub EULAToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EULAToolStripMenuItem.Click
+    Private Sub ManualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManualToolStripMenuItem.Click
 
         RunExternalProgram(strPublicAppInitials & "Manual.pdf")
 

@@ -10,11 +10,11 @@ Public Class frmOrdersVehiclesQuickAdd
     ''' This runs on every close, whether saved, cancelled or closed with Escape, so the orders
     ''' form's vehicle combo is always reloaded.
     ''' </summary>
-    Private Sub frmCustomersVehiclesQuickAdd_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmOrdersVehiclesQuickAdd_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Call frmOrdersMod.PopulateVehicleCombo()
     End Sub
 
-    Private Sub frmCustomersVehiclesQuickAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmOrdersVehiclesQuickAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Setting CancelButton makes Escape click Close.
         Me.CancelButton = btnClose
         Call ClearFields()
@@ -226,9 +226,9 @@ Public Class frmOrdersVehiclesQuickAdd
 
     Private Sub AddToVehicleDB()
         strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
-        Dim SQLConCheckVehicle As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
+        Dim SQLConAddVehicle As New SqlServerCe.SqlCeConnection(strPublicConnectionString)
         Try
-            SQLConCheckVehicle.Open()
+            SQLConAddVehicle.Open()
             Dim strSQLWrite As String
             strSQLWrite = "Insert into VehicleMakesModels" & strPublicAppInitials & " ("
             strSQLWrite += "Make, "
@@ -236,13 +236,13 @@ Public Class frmOrdersVehiclesQuickAdd
             strSQLWrite += ") Values ( "
             strSQLWrite = strSQLWrite & "@Make,"
             strSQLWrite = strSQLWrite & "@Model)"
-            Dim SQLCmdCheckVehicle As SqlServerCe.SqlCeCommand = New SqlServerCe.SqlCeCommand(strSQLWrite, SQLConCheckVehicle)
-            SQLCmdCheckVehicle.Parameters.AddWithValue("@Make", cmbMake.Text)
-            SQLCmdCheckVehicle.Parameters.AddWithValue("@Model", cmbModel.Text)
-            SQLCmdCheckVehicle.ExecuteNonQuery()
-            SQLConCheckVehicle.Close()
+            Dim SQLCmdAddVehicle As SqlServerCe.SqlCeCommand = New SqlServerCe.SqlCeCommand(strSQLWrite, SQLConAddVehicle)
+            SQLCmdAddVehicle.Parameters.AddWithValue("@Make", cmbMake.Text)
+            SQLCmdAddVehicle.Parameters.AddWithValue("@Model", cmbModel.Text)
+            SQLCmdAddVehicle.ExecuteNonQuery()
+            SQLConAddVehicle.Close()
         Catch ex As Exception
-            SQLConCheckVehicle.Close()
+            SQLConAddVehicle.Close()
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ") 'report and log error
         End Try
     End Sub

@@ -404,7 +404,7 @@ Public Class frmRptWorkOrder
         ByVal BusinessName As String, ByVal BusinessStreet As String, ByVal BusinessCityStatePostalCode As String, ByVal BusinessPhoneFax As String, ByVal BusinessEmailAddress As String, ByVal BusinessWebsite As String, _
         ByVal CustomerName As String, ByVal CustomerStreet As String, ByVal CustomerCityStatePostalCode As String, ByVal CustomerEmail As String, _
         ByVal YearMakeModel As String, ByVal VIN As String, _
-        ByVal License As String, ByVal Mileage As String, ByVal Tax1Name As String, ByVal Tax2Name As String, ByVal TTLLabor As Double, ByVal TTLParts As Double, ByVal TTLTaxSublets As Double, ByVal TTLFuelOil As Double, ByVal TTLMiscItems As Double, ByVal TTLTax1 As Double, ByVal TTLTax2 As Double, ByVal TTLTTL As Double, _
+        ByVal License As String, ByVal Mileage As String, ByVal Tax1Name As String, ByVal Tax2Name As String, ByVal TTLLabor As Double, ByVal TTLParts As Double, ByVal TTLSublets As Double, ByVal TTLFuelOil As Double, ByVal TTLMiscItems As Double, ByVal TTLTax1 As Double, ByVal TTLTax2 As Double, ByVal TTLTTL As Double, _
         ByVal Symptoms As String, _
         ByVal PaidText As String, ByVal Footer As String, _
         ByVal ItemCode As String, ByVal ItemName As String, ByVal TTLTotal As Double, ByVal SinglePrice As Double, ByVal Qty As Double)

@@ -8,7 +8,7 @@ Public Class frmToolsPictureAddEdit
         If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = Nothing
     End Sub
-    Private Sub frmPictureAddEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmToolsPictureAddEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CancelButton = btnClose
         ' Any failure while loading the existing picture is swallowed, so the dialog still opens
         ' with an empty picture box.

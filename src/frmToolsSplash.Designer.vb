@@ -23,7 +23,7 @@ Partial Class frmToolsSplash
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmToolsSplash))
-        Me.frmWebAddress = New System.Windows.Forms.Label
+        Me.lblWebAddress = New System.Windows.Forms.Label
         Me.lblCopyright = New System.Windows.Forms.Label
         Me.lblLicensedTo = New System.Windows.Forms.Label
         Me.lblVersion = New System.Windows.Forms.Label
@@ -36,17 +36,17 @@ Partial Class frmToolsSplash
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'frmWebAddress
+        'lblWebAddress
         '
-        Me.frmWebAddress.AutoSize = True
-        Me.frmWebAddress.BackColor = System.Drawing.Color.Transparent
-        Me.frmWebAddress.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.frmWebAddress.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.frmWebAddress.Location = New System.Drawing.Point(286, 7)
-        Me.frmWebAddress.Name = "frmWebAddress"
-        Me.frmWebAddress.Size = New System.Drawing.Size(160, 13)
-        Me.frmWebAddress.TabIndex = 109
-        Me.frmWebAddress.Text = "www.RenroVik.com"
+        Me.lblWebAddress.AutoSize = True
+        Me.lblWebAddress.BackColor = System.Drawing.Color.Transparent
+        Me.lblWebAddress.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblWebAddress.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.lblWebAddress.Location = New System.Drawing.Point(286, 7)
+        Me.lblWebAddress.Name = "lblWebAddress"
+        Me.lblWebAddress.Size = New System.Drawing.Size(160, 13)
+        Me.lblWebAddress.TabIndex = 109
+        Me.lblWebAddress.Text = "www.RenroVik.com"
         '
         'lblCopyright
         '
@@ -160,7 +160,7 @@ Partial Class frmToolsSplash
         Me.ClientSize = New System.Drawing.Size(458, 245)
         Me.ControlBox = False
         Me.Controls.Add(Me.btnActivate)
-        Me.Controls.Add(Me.frmWebAddress)
+        Me.Controls.Add(Me.lblWebAddress)
         Me.Controls.Add(Me.lblCopyright)
         Me.Controls.Add(Me.lblLicensedTo)
         Me.Controls.Add(Me.lblVersion)
@@ -182,7 +182,7 @@ Partial Class frmToolsSplash
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents frmWebAddress As System.Windows.Forms.Label
+    Friend WithEvents lblWebAddress As System.Windows.Forms.Label
     Friend WithEvents lblCopyright As System.Windows.Forms.Label
     Friend WithEvents lblLicensedTo As System.Windows.Forms.Label
     Friend WithEvents lblVersion As System.Windows.Forms.Label

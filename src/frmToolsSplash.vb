@@ -223,7 +223,7 @@ Public Class frmToolsSplash
     ''' GetDB must run before the first GetRecordCount, and strPublicAppInitials must be set before
     ''' the Settings2/Settings table names are built from it.
     ''' </summary>
-    Private Sub frmSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmToolsSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         strPublicProcedureName = Reflection.MethodBase.GetCurrentMethod().Name
         CreateNewFolder("c:\calvator\logs")
         Call GetDB()
@@ -287,7 +287,7 @@ Public Class frmToolsSplash
         End If
     End Sub
 
-    Private Sub frmWebAddress_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles frmWebAddress.Click
+    Private Sub lblWebAddress_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblWebAddress.Click
         DisplayURL("http://www.renrovik.com")
     End Sub
 

@@ -141,10 +141,10 @@ Public Class frmToolsVehicleMakesAndModels
 
         ''''Verify they want to delete the item
         Dim strQuestion As String
-        Dim dr As DialogResult
+        Dim Response As DialogResult
         strQuestion = "Delete this item?" & vbNewLine
-        dr = MessageBox.Show(strQuestion, "", MessageBoxButtons.YesNo)
-        If dr <> DialogResult.Yes Then
+        Response = MessageBox.Show(strQuestion, "", MessageBoxButtons.YesNo)
+        If Response <> DialogResult.Yes Then
             Exit Sub
         End If
 

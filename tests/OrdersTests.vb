@@ -37,7 +37,7 @@ Public Class OrdersTests
                 m.btnAdd.PerformClick()
                 m.Close()
             End Sub)
-        Run(Sub() Main().btnInvoices.PerformClick())
+        Run(Sub() Main().btnWorkOrders.PerformClick())
         Assert.False(afterClose)
         Assert.Equal(2, listed)
         Assert.Equal(1, narrowed)
@@ -70,7 +70,7 @@ Public Class OrdersTests
                 listed = {row.Count, row(0)("OrderNumber"), row(0)("CustomerName"), row(0)("YearMakeModel")}
                 m.Close()
             End Sub)
-        Run(Sub() Main().btnInvoices.PerformClick())
+        Run(Sub() Main().btnWorkOrders.PerformClick())
         Assert.Equal(New String() {"Brake squeal", "Oil leak"}, symptoms)
         Assert.Equal(2, itemsAfterRemove)
         Assert.Equal(New Object() {1, 301, "Ada Lovelace", "1967 Ford Mustang"}, listed)
@@ -104,7 +104,7 @@ Public Class OrdersTests
                 InvokeHandler(m, "DataGridView1_CellDoubleClick", m.DataGridView1, New DataGridViewCellEventArgs(1, 0))
                 m.Close()
             End Sub)
-        Run(Sub() Main().btnInvoices.PerformClick())
+        Run(Sub() Main().btnWorkOrders.PerformClick())
         Assert.Equal(New Object() {"Work Order 301 - Ada Lovelace", "1967 Ford Mustang", "45000", 2, 2}, shown)
         Assert.Equal(New Object() {"301|46000|Ada Lovelace"}, Query("select OrderNumber || '|' || VehicleMileageCurrent || '|' || CustomerName from OrdersMainRh").ToArray())
         Assert.Empty(Messages)
@@ -135,7 +135,7 @@ Public Class OrdersTests
                 m.btnAdd.PerformClick()
                 m.Close()
             End Sub)
-        Run(Sub() Main().btnInvoices.PerformClick())
+        Run(Sub() Main().btnWorkOrders.PerformClick())
         Assert.Equal(New String() {"Please License Plate, Year, Make and Model in all fields", "Duplicate License Plate."}, Messages.ToArray())
         Assert.Equal(New String() {"1967 Ford Mustang", "1931 Cord L-29"}, vehicles)
         Assert.Equal(1L, Query("select count(*) from VehicleMakesModelsRh where Make='Cord' and Model='L-29'")(0))
@@ -176,7 +176,7 @@ Public Class OrdersTests
                 m.btnAdd.PerformClick()
                 m.Close()
             End Sub)
-        Run(Sub() Main().btnInvoices.PerformClick())
+        Run(Sub() Main().btnWorkOrders.PerformClick())
         Assert.True(openAfterFailure)
         Assert.Equal(2, Messages.Count)
         Assert.Equal("No notes entered.", Messages(0))
@@ -212,7 +212,7 @@ Public Class OrdersTests
                 m.btnPrint.PerformClick()
                 m.Close()
             End Sub)
-        Run(Sub() Main().btnInvoices.PerformClick())
+        Run(Sub() Main().btnWorkOrders.PerformClick())
         Assert.Equal(New String() {"Please select a Work Order.", "Delete Item?" & vbNewLine, "Please select a Work Order."}, Messages.ToArray())
         Assert.Equal(0, left)
         Assert.Equal(0L, Query("select count(*) from OrdersMainRh")(0))
@@ -259,12 +259,12 @@ Public Class OrdersTests
                 m.btnAdd.PerformClick()
                 m.Close()
             End Sub)
-        Run(Sub() Main().btnInvoices.PerformClick())
+        Run(Sub() Main().btnWorkOrders.PerformClick())
         Assert.Equal(0, listedAfterClose)
         Assert.Equal(0, symptomsOfNext)
         ' Opening the list again clears the unsaved reservation.
         WhenShown(Of frmOrdersMain)(Sub(m) m.Close())
-        Run(Sub() Main().btnInvoices.PerformClick())
+        Run(Sub() Main().btnWorkOrders.PerformClick())
         Assert.Equal(0L, Query("select count(*) from OrdersMainRh")(0))
         Assert.Empty(Messages)
     End Sub
@@ -301,7 +301,7 @@ Public Class OrdersTests
                 m.btnAdd.PerformClick()
                 m.Close()
             End Sub)
-        Run(Sub() Main().btnInvoices.PerformClick())
+        Run(Sub() Main().btnWorkOrders.PerformClick())
     End Sub
 
     Private Shared Sub PickCustomer(ByVal f As frmOrdersFindCustomer, ByVal name As String)
@@ -345,7 +345,7 @@ Public Class OrdersTests
                 m.btnPrint.PerformClick()
                 m.Close()
             End Sub)
-        Run(Sub() Main().btnInvoices.PerformClick())
+        Run(Sub() Main().btnWorkOrders.PerformClick())
         Return rows
     End Function
 

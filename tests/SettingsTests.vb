@@ -114,7 +114,7 @@ Public Class SettingsTests
                 f.btnPrint.PerformClick()
                 f.btnClose.PerformClick()
             End Sub)
-        Run(Sub() My.MyProject.Forms.frmMain.btnInvoices.PerformClick())
+        Run(Sub() My.MyProject.Forms.frmMain.btnWorkOrders.PerformClick())
         Assert.Equal(New Object()() {New Object() {"Trim ring", 0D, "Thank you for your business", "Bayside Restorations", "12 Harbour Rd"},
                                      New Object() {"Hubcap", 20D, "Thank you for your business", "Bayside Restorations", "12 Harbour Rd"}}, rows)
     End Sub

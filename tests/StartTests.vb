@@ -119,7 +119,7 @@ Public Class StartTests
     Public Sub HelpHelpOpensTheManualInTheRunFolder()
         StartProgram()
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RhManual.pdf"), "RhManual.pdf")
-        Run(Sub() ClickMenu(My.MyProject.Forms.frmMain.EULAToolStripMenuItem))
+        Run(Sub() ClickMenu(My.MyProject.Forms.frmMain.ManualToolStripMenuItem))
         Assert.Empty(Messages)
     End Sub
 End Class

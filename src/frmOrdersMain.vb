@@ -274,7 +274,7 @@ Public Class frmOrdersMain
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
         Try
-            intCurrentRowIndex = Me.DataGridView1.CurrentRow.Index.ToString
+            intCurrentRowIndex = Me.DataGridView1.CurrentRow.Index
             ' Column 0 is the hidden ID column, because every grid query selects ID first. If
             ' there is no current row, the catch resets the selection to 0.
             intCurrentRowDBID = DataGridView1.Item(0, intCurrentRowIndex).Value

@@ -142,8 +142,7 @@ Public Class frmRptWorkOrder
         Dim strSymptoms As String = ""
 
         'Get Footer from the Settings table of these initials, where frmSettingsFooters saves it
-        Dim boo As Boolean = IsDBNull(GetStringSetting("Settings" & strPublicAppInitials, "RepairOrderFooter"))
-        If boo = True Then
+        If IsDBNull(GetStringSetting("Settings" & strPublicAppInitials, "RepairOrderFooter")) Then
             strFooter = ""
         Else
             strFooter = GetStringSetting("Settings" & strPublicAppInitials, "RepairOrderFooter")

@@ -28,13 +28,9 @@ Public Class frmToolsSendSingleEmail
                 myMessage.To.Add(New System.Net.Mail.MailAddress(txtEmailAddress.Text))
                 myMessage.From = New System.Net.Mail.MailAddress(strFromAddress)
 
-                Dim info As FileVersionInfo = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location)
-
                 myMessage.Subject = txtSubject.Text
                 myMessage.Body = txtMessage.Text
-                info = Nothing
-                ' The string "False" converts to the Boolean False, so the body is sent as plain text.
-                myMessage.IsBodyHtml = "False"
+                myMessage.IsBodyHtml = False
 
                 mySMTP.Host = strSMTPHost
                 mySMTP.Send(myMessage)

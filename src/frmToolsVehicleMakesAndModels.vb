@@ -174,8 +174,7 @@ Public Class frmToolsVehicleMakesAndModels
             ' Clicking the third row gives index 2, and the ID is then read from hidden column 0
             ' of that row. Any error, such as a cell with no value, leaves the ID at 0. This event
             ' fires for a click anywhere in a cell, blank space and the row header included.
-            intCurrentRowDBID = CInt(DataGridView1.CurrentRow.Index.ToString)
-            intCurrentRowDBID = DataGridView1.Item(0, intCurrentRowDBID).Value
+            intCurrentRowDBID = DataGridView1.Item(0, DataGridView1.CurrentRow.Index).Value
         Catch ex As Exception
             intCurrentRowDBID = 0
         End Try

@@ -598,7 +598,7 @@ Module modCreateVehicles
             cn.Close()
             ' Overwrites the shared strPublicProcedureName with this method's name,
             ' WriteMakeModel, for use in the log text.
-            strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name()
+            strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
             ' The logged text reads "modCreateVehicles: WriteMakeModel: " followed by the
             ' exception message and a trailing space.
             LogError("modCreateVehicles: " & strPublicProcedureName & ": " & ex.Message & " ")

@@ -79,7 +79,7 @@ Public Class frmOrdersNotes
     End Sub
 
     Private Sub frmOrdersNotes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Esc now closes the dialog without saving.
+        ' Esc closes the dialog without saving.
         Me.CancelButton = btnClose
         ReadData()
     End Sub

@@ -573,7 +573,7 @@ Module modCreateVehicles
 
             Dim strqr As String
             ' A table name cannot be passed as a parameter, so the initials are joined onto the
-            ' base name. For example, initials "RH" give VehicleMakesModelsRH. That table must
+            ' base name. For example, initials "Rh" give VehicleMakesModelsRh. That table must
             ' already exist, or every call logs an error.
             strqr = "Insert into VehicleMakesModels" & strPublicAppInitials & " ("
             strqr = strqr & "Make, "

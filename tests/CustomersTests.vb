@@ -7,8 +7,8 @@ Imports System.Reflection
 Imports System.Windows.Forms
 
 ''' <summary>
-''' The customers issue's jobs: the customer list and editor, a vehicle with its picture, and
-''' e-mail to a customer through a local SMTP server.
+''' The customer list and editor, a vehicle with its picture, and e-mail to a customer through a
+''' local SMTP server.
 ''' </summary>
 Public Class CustomersTests
 

@@ -4,7 +4,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 
 ''' <summary>
-''' The work orders issue's jobs, from the main window's Work Orders button: find a customer, add
+''' Work orders, from the main window's Work Orders button: find a customer, add
 ''' and edit an order, quick-add a vehicle, notes, the printed work order and delete.
 ''' </summary>
 Public Class OrdersTests

@@ -2,7 +2,7 @@ Imports System.Data.SqlServerCe
 Imports System.Data
 Imports System.IO
 
-''' <summary>The settings issue's jobs: the shop's settings, and the work order footer.</summary>
+''' <summary>The shop's settings, and the work order footer.</summary>
 Public Class SettingsTests
 
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.Data
 Imports System.Windows.Forms
 
-''' <summary>The build issue's jobs: first start, the makes and models list, Help > About and Help > Help.</summary>
+''' <summary>First start, the makes and models list, Help > About and Help > Help.</summary>
 Public Class StartTests
 
     <Fact>
